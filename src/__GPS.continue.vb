@@ -1,0 +1,4 @@
+Partial Public Class frmWfzEdit
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Public Class frmTfzAdd
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class frmwfyAdd
+    Inherits System.Windows.Forms.Form
+
+End Class

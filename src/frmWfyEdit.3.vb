@@ -1,0 +1,4 @@
+Partial Public Class frmWfyEdit
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,67 @@
+Partial Class frmtfyAdd
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents txtTfyAddZpv As System.Windows.Forms.TextBox
+    Friend WithEvents labTfyAddZpv As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddZkv As System.Windows.Forms.TextBox
+    Friend WithEvents labTfyAddZkv As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddZgf As System.Windows.Forms.TextBox
+    Friend WithEvents labTfyAddZgf As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddZpf As System.Windows.Forms.TextBox
+    Friend WithEvents labTfyAddZpf As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddZkf As System.Windows.Forms.TextBox
+    Friend WithEvents labTfyAddZkf As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddZgs As System.Windows.Forms.TextBox
+    Friend WithEvents labTfyAddZgs As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddZps As System.Windows.Forms.TextBox
+    Friend WithEvents labTfyAddZps As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddZks As System.Windows.Forms.TextBox
+    Friend WithEvents labTfyAddZks As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddZgt As System.Windows.Forms.TextBox
+    Friend WithEvents labTfyAddZgt As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddZpt As System.Windows.Forms.TextBox
+    Friend WithEvents labTfyAddZpt As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddZkt As System.Windows.Forms.TextBox
+    Friend WithEvents labTfyAddZkt As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddZgo As System.Windows.Forms.TextBox
+    Friend WithEvents labTfyAddZgo As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddQpv As System.Windows.Forms.TextBox
+    Friend WithEvents labTfyAddQpv As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddQkv As System.Windows.Forms.TextBox
+    Friend WithEvents labTfyAddQkv As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddQgf As System.Windows.Forms.TextBox
+    Friend WithEvents labTfyAddQgf As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddQpf As System.Windows.Forms.TextBox
+    Friend WithEvents labTfyAddQpf As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddQkf As System.Windows.Forms.TextBox
+    Friend WithEvents labTfyAddQkf As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddQgs As System.Windows.Forms.TextBox
+    Friend WithEvents labTfyAddQgs As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddQps As System.Windows.Forms.TextBox
+    Friend WithEvents labTfyAddQps As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddQks As System.Windows.Forms.TextBox
+    Friend WithEvents labTfyAddQks As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddQgt As System.Windows.Forms.TextBox
+    Friend WithEvents labTfyAddQgt As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddqpt As System.Windows.Forms.TextBox
+    Friend WithEvents labTfyAddQpt As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddQkt As System.Windows.Forms.TextBox
+    Friend WithEvents labTfyAddQkt As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddQgo As System.Windows.Forms.TextBox
+    Friend WithEvents labTfyAddQgo As System.Windows.Forms.Label
+    Friend WithEvents butTfyAddCancel As System.Windows.Forms.Button
+    Friend WithEvents butTfyAddOk As System.Windows.Forms.Button
+    Friend WithEvents txtTfyAddZpo As System.Windows.Forms.TextBox
+    Friend WithEvents Label19 As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddZko As System.Windows.Forms.TextBox
+    Friend WithEvents Label21 As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddZd As System.Windows.Forms.TextBox
+    Friend WithEvents Label18 As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddQpo As System.Windows.Forms.TextBox
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddQko As System.Windows.Forms.TextBox
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents txtTfyAddQd As System.Windows.Forms.TextBox
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+
+End Class
