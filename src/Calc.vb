@@ -121,10 +121,10 @@ Partial Module Calc
     Private yzkdz, yzpdz As Double
 
     Public Function GetCurrentDirectory() As String
-        ' Returns the folder that holds the running assembly, taken from its CodeBase, rather than
-        ' any process working directory.
+        ' Returns the folder that holds the running assembly, taken from its Location as a plain
+        ' path, rather than any process working directory.
         Dim dirPath = System.IO.Path.GetDirectoryName( _
-         System.Reflection.Assembly.GetExecutingAssembly().GetName().CodeBase)
+         System.Reflection.Assembly.GetExecutingAssembly().Location)
         '参数检查
         If Microsoft.VisualBasic.Right(dirPath, 1) <> System.IO.Path.DirectorySeparatorChar Then
             ' GetDirectoryName returns the folder without a trailing separator, so one is added

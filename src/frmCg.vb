@@ -1,0 +1,4 @@
+Public Class frmCg
+    Inherits System.Windows.Forms.Form
+
+End Class

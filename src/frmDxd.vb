@@ -1,0 +1,4 @@
+Public Class frmDxd
+    Inherits System.Windows.Forms.Form
+
+End Class

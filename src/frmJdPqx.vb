@@ -1,0 +1,4 @@
+Public Class frmJdPqx
+    Inherits System.Windows.Forms.Form
+
+End Class

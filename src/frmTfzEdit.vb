@@ -1,0 +1,4 @@
+Public Class frmTfzEdit
+    Inherits System.Windows.Forms.Form
+
+End Class

@@ -1,0 +1,4 @@
+Public Class frmtfyEdit
+    Inherits System.Windows.Forms.Form
+
+End Class
