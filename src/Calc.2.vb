@@ -247,7 +247,7 @@ Partial Module Calc
                     ' True opens the file for append, with the same encoding used to read it.
                     ' Finally closes the writer, and Catch passes any error out to the message
                     ' below.
-                    Dim myWriter As System.IO.StreamWriter = New System.IO.StreamWriter(AppPath + "参数文件\" & openFileName + "\其他参数.txt", True, System.Text.Encoding.Default)
+                    Dim myWriter As System.IO.StreamWriter = New System.IO.StreamWriter(AppPath + "参数文件\" & openFileName + "\其他参数.txt", True, System.Text.Encoding.Default) With {.NewLine = vbCrLf}
                     Try
                         myWriter.WriteLine("未设置")
                     Catch

@@ -405,7 +405,7 @@ Module Calc
         If (IO.File.Exists(strSourceFile)) Then ' 如果已有同名文件存在,则删除
             IO.File.Delete(strSourceFile)
         End If
-        sw = New IO.StreamWriter(strSourceFile, True, System.Text.Encoding.Default)
+        sw = New IO.StreamWriter(strSourceFile, True, System.Text.Encoding.Default) With {.NewLine = vbCrLf}
         Try
             ' Text after the last CRLF is not written back, so each line must end with CRLF.
             For lRow = 0 To UBound(strs) - 1
@@ -439,7 +439,7 @@ Module Calc
                 IO.File.Delete(strSourceFile)
                 Dim fs2 As New IO.FileStream(strSourceFile, IO.FileMode.Create) ' 新建文件
                 fs2.Close()
-                Dim sw As New IO.StreamWriter(strSourceFile, True, System.Text.Encoding.Default)
+                Dim sw As New IO.StreamWriter(strSourceFile, True, System.Text.Encoding.Default) With {.NewLine = vbCrLf}
 
                 For lRow = 0 To UBound(strs) - 1
                     If lRow <> intRow Then
@@ -487,7 +487,7 @@ Module Calc
         If (IO.File.Exists(strSourceFile)) Then ' 如果已有同名文件存在,则删除
             IO.File.Delete(strSourceFile)
         End If
-        sw = New IO.StreamWriter(strSourceFile, True, System.Text.Encoding.Default)
+        sw = New IO.StreamWriter(strSourceFile, True, System.Text.Encoding.Default) With {.NewLine = vbCrLf}
         Try
             For lRow = 0 To UBound(strs) - 1
                 If lRow = intRow Then

@@ -89,7 +89,7 @@ Public Class frmBpcs
                 If UBound(str) <= 4 Then
                     ' True opens in append mode, so one "未设置" line is added after the existing
                     ' rows.
-                    Dim sw As New StreamWriter(Calc.AppPath & "参数文件\" & Calc.openFileName & "\其他参数.txt", True, Encoding.Default)
+                    Dim sw As New StreamWriter(Calc.AppPath & "参数文件\" & Calc.openFileName & "\其他参数.txt", True, Encoding.Default) With {.NewLine = vbCrLf}
                     Try
                         sw.WriteLine("未设置")
                     Finally

@@ -56,7 +56,7 @@ Public Class frmCgAdd
             'lstIndex<0追加，否则插入
             If lstIndex < 0 Then
                 '追加
-                Dim sw As New System.IO.StreamWriter(AppPath + "参数文件\" + openFileName + "\超高参数.txt", True, System.Text.Encoding.Default)
+                Dim sw As New System.IO.StreamWriter(AppPath + "参数文件\" + openFileName + "\超高参数.txt", True, System.Text.Encoding.Default) With {.NewLine = vbCrLf}
                 Try
                     ' Field order must stay start chainage, start left, start right, end chainage,
                     ' end left, end right, because the load step reads the end values back by

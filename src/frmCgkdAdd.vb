@@ -97,7 +97,7 @@ Public Class frmCgkdAdd
                     If lstIndex < 0 Then
                         ' Append mode puts the new record last, which is the line the next prefill
                         ' reads.
-                        Dim sdw As New System.IO.StreamWriter(AppPath & "参数文件\" & openFileName & "\超高宽度参数.txt", True, System.Text.Encoding.Default)
+                        Dim sdw As New System.IO.StreamWriter(AppPath & "参数文件\" & openFileName & "\超高宽度参数.txt", True, System.Text.Encoding.Default) With {.NewLine = vbCrLf}
                         Try
                             ' Field order is start, end, median, four start widths, four end
                             ' widths, slope; Load reads fields by these positions.

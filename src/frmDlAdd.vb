@@ -22,7 +22,7 @@ Public Class frmDlAdd
             If lstIndex < 0 Then
                 ' Append mode with the system code page; Finally closes the file even if the write
                 ' throws.
-                Dim sw As StreamWriter = New StreamWriter(AppPath & "参数文件\" & openFileName & "\断链参数.txt", True, Encoding.Default) '创建写入
+                Dim sw As StreamWriter = New StreamWriter(AppPath & "参数文件\" & openFileName & "\断链参数.txt", True, Encoding.Default) With {.NewLine = vbCrLf} '创建写入
                 Try
                     sw.WriteLine(lcQd & "," & lcZd)
                 Catch

@@ -27,7 +27,7 @@ Public Class frmJdQdAdd
             Cursor.Current = Cursors.WaitCursor
             ' Opened in append mode with the system ANSI code page, so each accepted point adds
             ' one line and earlier lines are kept.
-            Dim sw As New IO.StreamWriter(AppPath & "参数文件\" & openFileName & "\平曲线参数.txt", True, System.Text.Encoding.Default)
+            Dim sw As New IO.StreamWriter(AppPath & "参数文件\" & openFileName & "\平曲线参数.txt", True, System.Text.Encoding.Default) With {.NewLine = vbCrLf}
             Try
                 ' Writes the trimmed text as typed, not a reparsed number, in chainage,X,Y order.
                 sw.WriteLine(qdlc & "," & qdx & "," & qdy)

@@ -30,7 +30,7 @@ Public Class frmJdZdAdd
             ' existing ones, and pressing OK twice writes the point twice. Default is the device's
             ' ANSI code page.
             Dim Sw As System.IO.StreamWriter = New System.IO.StreamWriter(AppPath & _
-                        "参数文件\" & openFileName & "\平曲线参数.txt", True, System.Text.Encoding.Default)
+                        "参数文件\" & openFileName & "\平曲线参数.txt", True, System.Text.Encoding.Default) With {.NewLine = vbCrLf}
             Try
                 Sw.WriteLine(ZdX & "," & ZdY)
             Catch

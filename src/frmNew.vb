@@ -28,7 +28,7 @@ Public Class frmNew
             newfs.Close()
             ' Encoding.Default is the system ANSI code page, so this file must be read back with
             ' the same encoding.
-            newsw = New StreamWriter(Calc.AppPath & "参数文件\项目名称.txt", True, System.Text.Encoding.Default)
+            newsw = New StreamWriter(Calc.AppPath & "参数文件\项目名称.txt", True, System.Text.Encoding.Default) With {.NewLine = vbCrLf}
             Try
                 newsw.WriteLine(strNewProjectName)
             Catch
@@ -59,7 +59,7 @@ Public Class frmNew
             qtcsfs.Close()
             ' Of all the files, only this one gets content: four placeholder lines. The others
             ' start empty.
-            Dim qtcssw As New StreamWriter(Calc.AppPath & "参数文件\" & strNewProjectName & "\其他参数.txt", True, System.Text.Encoding.Default)
+            Dim qtcssw As New StreamWriter(Calc.AppPath & "参数文件\" & strNewProjectName & "\其他参数.txt", True, System.Text.Encoding.Default) With {.NewLine = vbCrLf}
             Try
                 qtcssw.WriteLine("未设置")
                 qtcssw.WriteLine("未设置")
@@ -79,7 +79,7 @@ Public Class frmNew
                 Dim newsw As StreamWriter
                 ' The name is appended before the folder is made, so an exception after this point
                 ' leaves the name in the list.
-                newsw = New StreamWriter(Calc.AppPath & "参数文件\项目名称.txt", True, System.Text.Encoding.Default)
+                newsw = New StreamWriter(Calc.AppPath & "参数文件\项目名称.txt", True, System.Text.Encoding.Default) With {.NewLine = vbCrLf}
                 Try
                     newsw.WriteLine(strNewProjectName)
                 Catch
@@ -108,7 +108,7 @@ Public Class frmNew
                 dlfs.Close()
                 Dim qtcsfs As New FileStream(Calc.AppPath & "参数文件\" & strNewProjectName & "\其他参数.txt", FileMode.Create)
                 qtcsfs.Close()
-                Dim qtcssw As New StreamWriter(Calc.AppPath & "参数文件\" & strNewProjectName & "\其他参数.txt", True, System.Text.Encoding.Default)
+                Dim qtcssw As New StreamWriter(Calc.AppPath & "参数文件\" & strNewProjectName & "\其他参数.txt", True, System.Text.Encoding.Default) With {.NewLine = vbCrLf}
                 Try
                     qtcssw.WriteLine("未设置")
                     qtcssw.WriteLine("未设置")

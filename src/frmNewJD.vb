@@ -38,7 +38,7 @@ Public Class frmNewJD
                 ' A negative lstIndex appends to the end of the file; otherwise the record is
                 ' inserted at lstIndex.
                 If lstIndex < 0 Then
-                    Dim fileStrW As New StreamWriter(AppPath + "参数文件\" + openFileName + "\平曲线参数.txt", True, System.Text.Encoding.Default)
+                    Dim fileStrW As New StreamWriter(AppPath + "参数文件\" + openFileName + "\平曲线参数.txt", True, System.Text.Encoding.Default) With {.NewLine = vbCrLf}
                     Try
                         fileStrW.WriteLine(jdh + "," + jdX + "," + jdY + "," + hqothl + "," + hqttlcd + "," + bj)
                     Catch

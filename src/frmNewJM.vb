@@ -47,7 +47,7 @@ Public Class frmNewJM
         ' lstIndex and the form closes without offering another entry.
         If lstIndex < 0 Then
             '执行添加
-            tempFile = New StreamWriter(AppPath & "参数文件\" & openFileName & "\平曲线参数.txt", True, System.Text.Encoding.Default)
+            tempFile = New StreamWriter(AppPath & "参数文件\" & openFileName & "\平曲线参数.txt", True, System.Text.Encoding.Default) With {.NewLine = vbCrLf}
             Try
                 tempFile.WriteLine(tempStrQdlc & "," & tempStrZdlc & "," & tempStrX & "," & tempStrY & "," & tempStrFwj & "," & tempStrQdr & "," & tempStrZdr)
             Catch ex As Exception

@@ -78,7 +78,7 @@ Public Class frmSqxQdAdd
             Cursor.Current = Cursors.WaitCursor
             ' True appends, so each start point adds a new line at the end of the file instead of
             ' replacing one.
-            Dim fs As New IO.StreamWriter(AppPath & "参数文件\" & openFileName & "\竖曲线参数.txt", True, System.Text.Encoding.Default)
+            Dim fs As New IO.StreamWriter(AppPath & "参数文件\" & openFileName & "\竖曲线参数.txt", True, System.Text.Encoding.Default) With {.NewLine = vbCrLf}
             ' Finally closes the writer even when the write throws.
             Try
                 fs.WriteLine(qdlc & "," & qdgc)

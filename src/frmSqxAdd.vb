@@ -33,7 +33,7 @@ Public Class frmSqxAdd
             ' otherwise it is inserted at that index.
             If Calc.lstIndex < 0 Then
                 ' Append mode with the system default encoding, matching the reader below.
-                Dim wFile As System.IO.StreamWriter = New System.IO.StreamWriter(Calc.AppPath & "参数文件\" & Calc.openFileName & "\竖曲线参数.txt", True, System.Text.Encoding.Default) '分段信息写入文件
+                Dim wFile As System.IO.StreamWriter = New System.IO.StreamWriter(Calc.AppPath & "参数文件\" & Calc.openFileName & "\竖曲线参数.txt", True, System.Text.Encoding.Default) With {.NewLine = vbCrLf} '分段信息写入文件
                 Try
                     wFile.WriteLine(lc & "," & gc & "," & bj)
                 Catch ex As Exception

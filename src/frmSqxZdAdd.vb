@@ -27,7 +27,7 @@ Partial Public Class frmSqxZdAdd
 
             ' Append mode leaves the start point in the file and adds the end point as a new line,
             ' encoded in the system ANSI code page.
-            Dim writer As New StreamWriter(AppPath & "参数文件\" & openFileName & "\竖曲线参数.txt", True, System.Text.Encoding.Default)
+            Dim writer As New StreamWriter(AppPath & "参数文件\" & openFileName & "\竖曲线参数.txt", True, System.Text.Encoding.Default) With {.NewLine = vbCrLf}
             Try
                 writer.WriteLine(zdlc & "," & zdgc)
             Catch

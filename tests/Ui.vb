@@ -10,11 +10,15 @@ Friend Module Ui
         End Get
     End Property
 
-    ''' <summary>Shows the main window and points the program's data folder at a new empty folder.</summary>
+    ''' <summary>As at a new start: the main window alone, the data folder a new empty one, no chain breaks loaded.</summary>
     Friend Sub Fresh()
+        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
+            If f IsNot Main Then f.Dispose()
+        Next
         Main.Show()
         AppPath = Path.Combine(Path.GetTempPath(), "survey-tests", Guid.NewGuid().ToString("N")) & "/"
         Directory.CreateDirectory(AppPath)
+        bDl = False : ddd = 0
     End Sub
 
     ''' <summary>The newest open form of type T.</summary>
@@ -22,16 +26,17 @@ Friend Module Ui
         Return Application.OpenForms.OfType(Of T)().Last()
     End Function
 
-    ''' <summary>Runs act; each message box it opens is answered with reply, its caption and text kept in Messages.</summary>
-    Friend Sub Answer(act As Action, Optional reply As DialogResult = DialogResult.OK)
+    ''' <summary>Runs act; the n-th message box it opens is answered with replies(n) (OK past their end), its caption and text kept in Messages.</summary>
+    Friend Sub Answer(act As Action, ParamArray replies() As DialogResult)
         Messages.Clear()
+        Dim seen As New HashSet(Of Form)
         Dim t As New Timer With {.Interval = 20}
         AddHandler t.Tick,
             Sub()
-                For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) o.Modal).ToList()
+                For Each f As Form In Application.OpenForms.Cast(Of Form).Where(Function(o) o.Modal AndAlso seen.Add(o)).ToList()
                     Dim text = f.GetType().GetField("msgbox_text", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+                    f.DialogResult = If(Messages.Count < replies.Length, replies(Messages.Count), DialogResult.OK)
                     Messages.Add(f.Text & ":" & If(text Is Nothing, "", text.GetValue(f)))
-                    f.DialogResult = reply
                 Next
             End Sub
         t.Start()
@@ -41,4 +46,44 @@ Friend Module Ui
             t.Dispose()
         End Try
     End Sub
+
+    ''' <summary>Path of a project's file under the data folder.</summary>
+    Friend Function ProjectFile(project As String, name As String) As String
+        Return AppPath & "参数文件/" & project & "/" & name
+    End Function
+
+    ''' <summary>The lines of a project's file as the program's readers split them (on CRLF, the empty piece after the last one dropped).</summary>
+    Friend Function Lines(project As String, name As String) As String()
+        Dim parts = File.ReadAllText(ProjectFile(project, name), Text.Encoding.Default).Split({vbCrLf}, StringSplitOptions.None)
+        Return parts.Take(parts.Length - 1).ToArray()
+    End Function
+
+    ''' <summary>项目→新建项目 with the given name.</summary>
+    Friend Sub NewProject(name As String)
+        Main.MenuItem12.PerformClick()
+        Dim f = Shown(Of frmNew)()
+        f.txtNewProjectName.Text = name
+        Answer(Sub() f.butNewProjectOK.PerformClick())
+    End Sub
+
+    ''' <summary>项目→打开项目 on the given project.</summary>
+    Friend Sub OpenProject(name As String)
+        Main.MenuItem2.PerformClick()
+        Dim f = Shown(Of frmProject)()
+        f.lstProject.SelectedItem = name
+        Answer(Sub() f.butProjectOk.PerformClick())
+    End Sub
+
+    ''' <summary>项目→编辑项目 on the given project, then 下一步 with the radio button that choose picks; returns the editor that opens.</summary>
+    Friend Function EditData(Of T As Form)(name As String, choose As Func(Of frmDataSelect, RadioButton), ParamArray replies() As DialogResult) As T
+        Main.MenuItem13.PerformClick()
+        Dim f = Shown(Of frmEdit)()
+        f.lstProject.SelectedItem = name
+        f.butOk.PerformClick()
+        Dim data = Shown(Of frmDataSelect)()
+        choose(data).Checked = True
+        Answer(Sub() data.butDataNext.PerformClick(), replies)
+        data.Dispose()
+        Return Shown(Of T)()
+    End Function
 End Module
