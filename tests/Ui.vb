@@ -86,4 +86,24 @@ Friend Module Ui
         data.Dispose()
         Return Shown(Of T)()
     End Function
+
+    ''' <summary>Writes a project's file, one CRLF-ended line a record.</summary>
+    Friend Sub WriteLines(project As String, name As String, ParamArray records() As String)
+        File.WriteAllText(ProjectFile(project, name), String.Concat(records.Select(Function(r) r & vbCrLf)), Text.Encoding.Default)
+    End Sub
+
+    ''' <summary>A project, made with 新建项目, whose alignment is the one intersection of the worked example: start 0 at (1000,1000), JD1 at (1400,1300), end at (1700,1900).</summary>
+    Friend Sub ExampleProject(name As String)
+        NewProject(name)
+        WriteLines(name, "其他参数.txt", "交点法", "线性", "1", "1", "未设置")
+        WriteLines(name, "平曲线参数.txt", "0,1000,1000", "JD1,1400,1300,50,50,300", "1700,1900")
+    End Sub
+
+    ''' <summary>放样 tab: stakes out chainage lc; returns "X,Y,切线方位角".</summary>
+    Friend Function Stake(lc As String, Optional kind As String = "中桩", Optional offset As String = "") As String
+        Main.TabControl1.SelectedTab = Main.TabPage2
+        Main.txtFyLc.Text = lc : Main.cboxFy.Text = kind : Main.txtFyPj.Text = offset
+        Answer(Sub() Main.butFyCalc.PerformClick())
+        Return Main.txtFyX.Text & "," & Main.txtFyY.Text & "," & Main.txtFyQxfwj.Text
+    End Function
 End Module
