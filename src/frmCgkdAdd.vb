@@ -36,18 +36,19 @@ Public Class frmCgkdAdd
             ' WriteLine ends every record with CRLF, so the last Split element is empty and Length
             ' - 2 is the last saved record.
             datArr = Split(fileArr(fileArr.Length - 2), ",")
-            ' A new range starts where the previous record's end chainage (field 1) left off.
+            ' A new range starts where the previous record's end chainage (field 1) left off, with
+            ' its end widths (fields 7 to 10), median (2) and slope (11).
             Me.txtCgkdAddQd.Text = datArr(1)
             Me.txtCgkdAddZd.Text = ""
-            Me.txtCgkdAddQzl.Text = datArr(6)
-            Me.txtCgkdAddQyl.Text = datArr(7)
-            Me.txtCgkdAddQzj.Text = datArr(8)
-            Me.txtCgkdAddQyj.Text = datArr(9)
+            Me.txtCgkdAddQzl.Text = datArr(7)
+            Me.txtCgkdAddQyl.Text = datArr(8)
+            Me.txtCgkdAddQzj.Text = datArr(9)
+            Me.txtCgkdAddQyj.Text = datArr(10)
             Me.txtCgkdAddZzl.Text = ""
             Me.txtCgkdAddZyl.Text = ""
             Me.txtCgkdAddZzj.Text = ""
             Me.txtCgkdAddZyj.Text = ""
-            Me.txtCgkdAddFgd.Text = datArr(10)
+            Me.txtCgkdAddFgd.Text = datArr(2)
             Me.txtCgkdAddLjpd.Text = datArr(11)
             Me.txtCgkdAddZd.Focus()
         End If

@@ -36,7 +36,7 @@ Public Class frmCgkdEdit
         strfgd = txtCgkdEditFgd.Text.Trim
         strljpd = txtCgkdEditLjpd.Text.Trim
 
-        If strQd = "" Or strZd = "" Or strQzl = "" Or strQyl = "" Or strQzj = "" Or strzyj = "" Or strZzl = "" Or strZyl = "" Or strzzj = "" Or strzyj = "" Or strfgd = "" Or strljpd = "" Then
+        If strQd = "" Or strZd = "" Or strQzl = "" Or strQyl = "" Or strQzj = "" Or strQyj = "" Or strZzl = "" Or strZyl = "" Or strzzj = "" Or strzyj = "" Or strfgd = "" Or strljpd = "" Then
             MsgBox("参数不能为空！", , "注意")
             Exit Sub
         Else
@@ -47,10 +47,11 @@ Public Class frmCgkdEdit
             Else
                 If IsNumeric(strQd) And IsNumeric(strZd) And IsNumeric(strQzl) And IsNumeric(strQyl) And IsNumeric(strQzj) And IsNumeric(strQyj) And IsNumeric(strZzl) And IsNumeric(strZyl) And IsNumeric(strzzj) And IsNumeric(strzyj) And IsNumeric(strfgd) And IsNumeric(strljpd) Then
                     Cursor.Current = Cursors.WaitCursor
-                    ' The record is written as twelve comma-joined fields in the same order that
-                    ' the Load handler splits them. Reordering either side shifts every field.
+                    ' The record is written as twelve comma-joined fields in the order frmCgkdAdd
+                    ' writes and getData reads: start, end, median, four start widths, four end
+                    ' widths, slope. The Load handler splits them in the same order.
                     ' Calc.lstIndex picks which entry in the file is replaced.
-                    Call Calc.ReplaceTxt(strQd + "," + strZd + "," + strQzl + "," + strQyl + "," + strQzj + "," + strQyj + "," + strZzl + "," + strZyl + "," + strzzj + "," + strzyj + "," + strfgd + "," + strljpd, Calc.AppPath + "参数文件\" + Calc.openFileName + "\超高宽度参数.txt", Calc.lstIndex)
+                    Call Calc.ReplaceTxt(strQd + "," + strZd + "," + strfgd + "," + strQzl + "," + strQyl + "," + strQzj + "," + strQyj + "," + strZzl + "," + strZyl + "," + strzzj + "," + strzyj + "," + strljpd, Calc.AppPath + "参数文件\" + Calc.openFileName + "\超高宽度参数.txt", Calc.lstIndex)
                     Dim frmCgkd As New frmCgkd()
                     frmCgkd.Show()
                     Me.Dispose()
@@ -70,15 +71,15 @@ Public Class frmCgkdEdit
         strData = Split(strText, ",")
         txtCgkdEditQd.Text = strData(0)
         txtCgkdEditZd.Text = strData(1)
-        txtCgkdEditQzl.Text = strData(2)
-        txtCgkdEditQyl.Text = strData(3)
-        txtCgkdEditQzj.Text = strData(4)
-        txtCgkdEditQyj.Text = strData(5)
-        txtCgkdEditZzl.Text = strData(6)
-        txtCgkdEditZyl.Text = strData(7)
-        txtCgkdEditZzj.Text = strData(8)
-        txtCgkdEditZyj.Text = strData(9)
-        txtCgkdEditFgd.Text = strData(10)
+        txtCgkdEditFgd.Text = strData(2)
+        txtCgkdEditQzl.Text = strData(3)
+        txtCgkdEditQyl.Text = strData(4)
+        txtCgkdEditQzj.Text = strData(5)
+        txtCgkdEditQyj.Text = strData(6)
+        txtCgkdEditZzl.Text = strData(7)
+        txtCgkdEditZyl.Text = strData(8)
+        txtCgkdEditZzj.Text = strData(9)
+        txtCgkdEditZyj.Text = strData(10)
         txtCgkdEditLjpd.Text = strData(11)
     End Sub
 End Class

@@ -1,4 +1,68 @@
-Public Class frmDxd
-    Inherits System.Windows.Forms.Form
+Imports System.IO
+Imports System.Text
 
+Public Class frmDxd
+
+    Private Sub frmDxd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Cursor.Current = Cursors.WaitCursor
+        Dim arr() As String
+        Dim fs As New System.IO.FileStream(AppPath & "参数文件\" & openFileName & "\导线点参数.txt", FileMode.Open)
+        lstDxd.Items.Clear()
+        '先读取所有信息
+        Dim sr As New StreamReader(fs, Encoding.Default)
+        Dim strtemp As String = sr.ReadToEnd.ToString
+        sr.Close()
+        fs.Close()
+        Dim i As Integer
+        arr = Strings.Split(strtemp, vbCrLf)
+
+        If Not strtemp = "" Then
+            ' The last Split element is the empty tail after the final vbCrLf and is skipped.
+            For i = 0 To UBound(arr) - 1
+                lstDxd.Items.Add(arr(i))
+            Next i
+        End If
+        Cursor.Current = Cursors.Default
+    End Sub
+
+    Private Sub MenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem1.Click
+        ' -1 means no selected point, so frmDxdEdit starts empty and appends.
+        lstIndex = -1
+        Dim frmDxdEdit As New frmDxdEdit
+        frmDxdEdit.Show()
+        Me.Dispose()
+    End Sub
+
+    Private Sub MenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem2.Click
+        Dim str As String
+        str = lstDxd.Text
+        lstIndex = lstDxd.SelectedIndex
+        If Not str = "" Then
+            Dim frmDxdEdit As New frmDxdEdit
+            frmDxdEdit.Show()
+            Me.Dispose()
+        Else
+            MsgBox("请先选择一个点！", MsgBoxStyle.OkOnly, "注意")
+        End If
+    End Sub
+
+    Private Sub MenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem3.Click
+        If lstDxd.SelectedIndex < 0 Then
+            MsgBox("请选择一个点！", MsgBoxStyle.OkOnly, "注意")
+            Exit Sub
+        End If
+        lstIndex = lstDxd.SelectedIndex
+        If MsgBox("确认删除当前导线点吗？", MsgBoxStyle.YesNo, "提示") = MsgBoxResult.Yes Then
+            delTxt(AppPath & "参数文件\" & openFileName & "\导线点参数.txt", lstIndex)
+            ' Reload so the list rows match the file lines again.
+            frmDxd_Load(sender, e)
+        End If
+    End Sub
+
+    Private Sub MenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MenuItem4.Click
+        Cursor.Current = Cursors.WaitCursor
+        getData()
+        Cursor.Current = Cursors.Default
+        Me.Dispose()
+    End Sub
 End Class

@@ -33,8 +33,18 @@ Public Class frmDxdEdit
             ' Record format is "point,X,Y," with a trailing comma, e.g. "P3,3012.45,512.80,"; Load
             ' reads fields 0 to 2 back.
             Dim str As String = dName + "," + dX + "," + dY + ","
-            ' Calc.lstIndex picks the line replaced, the same line Load read.
-            Calc.ReplaceTxt(str, Calc.AppPath + "参数文件\" + Calc.openFileName + "\导线点参数.txt", Calc.lstIndex)
+            ' A negative Calc.lstIndex appends a new point; otherwise it picks the line replaced,
+            ' the same line Load read.
+            If Calc.lstIndex < 0 Then
+                Dim sw As New IO.StreamWriter(Calc.AppPath + "参数文件\" + Calc.openFileName + "\导线点参数.txt", True, System.Text.Encoding.Default) With {.NewLine = vbCrLf}
+                Try
+                    sw.WriteLine(str)
+                Finally
+                    sw.Close()
+                End Try
+            Else
+                Calc.ReplaceTxt(str, Calc.AppPath + "参数文件\" + Calc.openFileName + "\导线点参数.txt", Calc.lstIndex)
+            End If
             Dim openfrm As frmDxd = New frmDxd
             openfrm.Show()
             Me.Dispose()
@@ -47,6 +57,8 @@ Public Class frmDxdEdit
     End Sub
 
     Private Sub frmDxdEdit_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        ' A new point (Calc.lstIndex < 0) starts with empty boxes.
+        If Calc.lstIndex < 0 Then Exit Sub
         '获取点号
         Dim str As String = Calc.getTxt(Calc.AppPath + "参数文件\" + Calc.openFileName + "\导线点参数.txt", Calc.lstIndex)
         '分开点号中的每个元素
