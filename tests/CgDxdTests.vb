@@ -30,6 +30,7 @@ Public Class CgDxdTests
 
         OpenProject("A")
         Assert.Equal({"D1", "D2"}, Main.comCz.Items.Cast(Of String))
+        Main.TabControl1.SelectedTab = Main.TabPage1
         Main.comCz.SelectedIndex = 0 : Main.comHs.SelectedIndex = 1
         Main.butHsCalc.PerformClick()
         Assert.Equal("315度00分00秒", Main.txtHsfwj.Text)

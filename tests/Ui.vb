@@ -10,10 +10,10 @@ Friend Module Ui
         End Get
     End Property
 
-    ''' <summary>As at a new start: the main window alone, the data folder a new empty one, no chain breaks loaded.</summary>
+    ''' <summary>As at a new start: a new main window alone, the data folder a new empty one, no chain breaks loaded.</summary>
     Friend Sub Fresh()
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            If f IsNot Main Then f.Dispose()
+            f.Dispose()
         Next
         Main.Show()
         AppPath = Path.Combine(Path.GetTempPath(), "survey-tests", Guid.NewGuid().ToString("N")) & "/"
