@@ -106,4 +106,24 @@ Friend Module Ui
         Answer(Sub() Main.butFyCalc.PerformClick())
         Return Main.txtFyX.Text & "," & Main.txtFyY.Text & "," & Main.txtFyQxfwj.Text
     End Function
+
+    Private ReadOnly SlopeSuffixes As String() = {"d", "ko", "po", "go", "kt", "pt", "gt", "ks", "ps", "gs", "kf", "pf", "gf", "kv", "pv", "gv", "kx", "px", "gx", "ke", "pe", "ge", "kh", "ph", "gh", "kn", "pn", "gn", "kz", "pz"}
+
+    ''' <summary>The boxes of a slope form for n tiers in line order: prefix & "Q…" for the start section, then prefix & "Z…".</summary>
+    Friend Function SlopeBoxes(f As Form, prefix As String, n As Integer) As TextBox()
+        Return {"Q", "Z"}.SelectMany(Function(s) SlopeSuffixes.Take(3 * n).Select(Function(x) CType(f.Controls.Find(prefix & s & x, True).Single(), TextBox))).ToArray()
+    End Function
+
+    ''' <summary>Types the comma-separated values into the boxes, in order.</summary>
+    Friend Sub Fill(boxes As TextBox(), values As String)
+        Dim v = values.Split(","c)
+        For i = 0 To boxes.Length - 1
+            boxes(i).Text = v(i)
+        Next
+    End Sub
+
+    ''' <summary>The texts of the boxes, comma-joined.</summary>
+    Friend Function Texts(boxes As TextBox()) As String
+        Return String.Join(",", boxes.Select(Function(b) b.Text))
+    End Function
 End Module
