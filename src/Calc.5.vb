@@ -504,6 +504,47 @@ Module Calc
         End Try
     End Sub
 
+    ''' <summary>
+    ''' Name suffixes of the slope forms' boxes in line order: 里程, then k, p and g of each tier.
+    ''' </summary>
+    Private ReadOnly bpSuffix() As String = {"d", "ko", "po", "go", "kt", "pt", "gt", "ks", "ps", "gs", "kf", "pf", "gf", "kv", "pv", "gv", "kx", "px", "gx", "ke", "pe", "ge", "kh", "ph", "gh", "kn", "pn", "gn", "kz", "pz"}
+
+    ''' <summary>
+    ''' The boxes of one fill or cut line for tj tiers in file order: the start section's 3 × tj
+    ''' boxes (prefix &amp; "Q" &amp; suffix), then the end section's (prefix &amp; "Z" &amp; suffix). As
+    ''' in the forms' layouts, a tj outside 2 to max shows one tier.
+    ''' </summary>
+    Public Function bpBoxes(ByVal frm As Form, ByVal prefix As String, ByVal tj As Integer, ByVal max As Integer) As TextBox()
+        Dim n As Integer = 3
+        If tj >= 2 And tj <= max Then n = 3 * tj
+        Dim boxes(2 * n - 1) As TextBox
+        For i As Integer = 0 To n - 1
+            ' Controls finds a name whatever its case, so txtWfzAddqgh answers to "txtWfzAddQgh".
+            boxes(i) = frm.Controls(prefix & "Q" & bpSuffix(i))
+            boxes(n + i) = frm.Controls(prefix & "Z" & bpSuffix(i))
+        Next
+        Return boxes
+    End Function
+
+    ''' <summary>
+    ''' The boxes' trimmed texts joined with commas. An empty or non-numeric box is reported and
+    ''' gives "".
+    ''' </summary>
+    Public Function txtLine(ByVal boxes() As TextBox) As String
+        Dim str As String = ""
+        For Each box As TextBox In boxes
+            If box.Text.Trim = "" Then
+                MsgBox("参数不能为空！", , "注意")
+                Return ""
+            ElseIf Not IsNumeric(box.Text.Trim) Then
+                MsgBox("参数应为数字！", , "提示")
+                Return ""
+            End If
+            str = str & "," & box.Text.Trim
+        Next
+        Return str.Substring(1)
+    End Function
+
 #End Region
 
 End Module

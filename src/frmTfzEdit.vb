@@ -9,7 +9,7 @@ Public Class frmTfzEdit
         Me.Text = "修改"
         ' The line must hold a field for every box shown, or the indexing below throws.
         Dim ar() As String = Split(getTxt(AppPath & "参数文件\" & openFileName & "\左幅填方参数.txt", lstIndex), ",")
-        Dim boxes() As TextBox = tfzBoxes()
+        Dim boxes() As TextBox = bpBoxes(Me, "txtTfzAdd", tftj, 5)
         For i As Integer = 0 To UBound(boxes)
             boxes(i).Text = ar(i)
         Next

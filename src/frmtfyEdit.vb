@@ -9,7 +9,7 @@ Public Class frmtfyEdit
         Me.Text = "修改"
         ' The line must hold a field for every box shown, or the indexing below throws.
         Dim ar() As String = Split(getTxt(AppPath & "参数文件\" & openFileName & "\右幅填方参数.txt", lstIndex), ",")
-        Dim boxes() As TextBox = tfyBoxes()
+        Dim boxes() As TextBox = bpBoxes(Me, "txtTfyAdd", tftj, 5)
         For i As Integer = 0 To UBound(boxes)
             boxes(i).Text = ar(i)
         Next
