@@ -16,4 +16,13 @@ Partial Public Class frmWfyEdit
 
     End Sub
 
+    '确定
+    Private Sub butWfyEditOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butWfyEditOk.Click
+        Dim strLine As String = txtLine(bpBoxes(Me, "txtWfyEdit", wftj, 10))
+        If strLine = "" Then Exit Sub
+        ReplaceTxt(strLine, AppPath & "参数文件\" & openFileName & "\右幅挖方参数.txt", lstIndex)
+        Dim f As New frmWfy
+        f.Show()
+        Me.Dispose()
+    End Sub
 End Class

@@ -15,4 +15,13 @@ Partial Public Class frmWfzEdit
         Me.Dispose()
     End Sub
 
+    '确定
+    Private Sub butWfzEditOk_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butWfzEditOk.Click
+        Dim strLine As String = txtLine(bpBoxes(Me, "txtWfzEdit", wftj, 10))
+        If strLine = "" Then Exit Sub
+        ReplaceTxt(strLine, AppPath & "参数文件\" & openFileName & "\左幅挖方参数.txt", lstIndex)
+        Dim f As New frmWfz
+        f.Show()
+        Me.Dispose()
+    End Sub
 End Class
