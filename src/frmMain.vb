@@ -176,8 +176,8 @@ Public Class frmMain
             End If
             Calc.xi = txtCzX.Text
         Else
-            ' Both no selection and the item at index 0 give a station coordinate of 0 here.
-            If comCz.SelectedIndex > 0 Then
+            ' With no point selected the station coordinate is 0.
+            If comCz.SelectedIndex >= 0 Then
                 Calc.xi = Calc.dxdX(comCz.SelectedIndex) '数据赋值 
             Else
                 Calc.xi = 0
@@ -190,7 +190,7 @@ Public Class frmMain
             End If
             Calc.yi = txtCzY.Text
         Else
-            If comCz.SelectedIndex > 0 Then
+            If comCz.SelectedIndex >= 0 Then
                 Calc.yi = Calc.dxdY(comCz.SelectedIndex) '数据赋值 
             Else
                 Calc.yi = 0

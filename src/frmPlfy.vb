@@ -164,8 +164,8 @@ Public Class frmPlfy
             End If
         End If
 
-        ' A typed station coordinate wins. Otherwise the selected control point is used, and index
-        ' 0 or no selection gives 0.
+        ' A typed station coordinate wins. Otherwise the selected control point is used, and no
+        ' selection gives 0.
         If Not frmMain.txtCzX.Text.Trim = "" Then '放样测站坐标
             If Not IsNumeric(frmMain.txtCzX.Text.Trim) Then
                 MsgBox("测站X坐标必须为数字！", MsgBoxStyle.OkOnly, "提示")
@@ -174,7 +174,7 @@ Public Class frmPlfy
                 Calc.xi = CDbl(frmMain.txtCzX.Text)
             End If
         Else
-            If frmMain.comCz.SelectedIndex > 0 Then
+            If frmMain.comCz.SelectedIndex >= 0 Then
                 Calc.xi = Calc.dxdX(frmMain.comCz.SelectedIndex)
             Else
                 Calc.xi = 0
@@ -188,7 +188,7 @@ Public Class frmPlfy
                 Calc.yi = CDbl(frmMain.txtCzY.Text)
             End If
         Else
-            If frmMain.comCz.SelectedIndex > 0 Then
+            If frmMain.comCz.SelectedIndex >= 0 Then
                 Calc.yi = Calc.dxdY(frmMain.comCz.SelectedIndex)
             Else
                 Calc.yi = 0
