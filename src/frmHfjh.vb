@@ -87,8 +87,8 @@ Public Class frmHfjh
             x = Math.Cos((DEG(jd) - hjjd) * Math.PI / 180) * hjjlo + cdox
             y = Math.Sin((DEG(jd) - hjjd) * Math.PI / 180) * hjjlo + cdoy
         End If
-        ' Catches that NaN. The match relies on the current culture's NaN text.
-        If x.ToString = "非数字" Or y.ToString = "非数字" Then
+        ' Catches that NaN, whatever the current culture calls it.
+        If Double.IsNaN(x) Or Double.IsNaN(y) Then
             MsgBox("输入的数据无法交会！", , "注意")
             Exit Sub
         End If
