@@ -527,6 +527,33 @@ Module Calc
     End Function
 
     ''' <summary>
+    ''' Lays out a cut form's line boxes as frmWfzEdit's Load does for their tier count: each row
+    ''' past the first three of a section goes 22 pixels under the one before (labels from Label5
+    ''' or Label19, boxes from the third box of the section), the end section's first three rows
+    ''' (Label18, Label21, Label19) follow the start section's last, and the buttons the end
+    ''' section's last. One tier keeps the designer's layout.
+    ''' </summary>
+    Public Sub bpLayout(ByVal frm As Form, ByVal boxes() As TextBox, ByVal butOk As Button, ByVal butCancel As Button)
+        Dim n As Integer = boxes.Length \ 2
+        If n <= 3 Then Exit Sub
+        Dim heads() As Control = {frm.Controls("Label18"), frm.Controls("Label21"), frm.Controls("Label19")}
+        For i As Integer = 3 To 2 * n - 1
+            If i >= n And i < n + 3 Then
+                heads(i - n).Top = frm.Controls("lab" & boxes(n - 1).Name.Substring(3)).Top + 22 * (i - n + 1)
+                boxes(i).Top = boxes(n - 1).Top + 22 * (i - n + 1)
+            Else
+                Dim lab As Control = frm.Controls("lab" & boxes(i).Name.Substring(3))
+                lab.Top = If(i < n, frm.Controls("Label5"), heads(2)).Top + 22 * (i Mod n - 2)
+                boxes(i).Top = boxes(If(i < n, 2, n + 2)).Top + 22 * (i Mod n - 2)
+                lab.Visible = True
+                boxes(i).Visible = True
+            End If
+        Next
+        butOk.Top = heads(2).Top + 22 * (n - 2)
+        butCancel.Top = boxes(n + 2).Top + 22 * (n - 2) + 3
+    End Sub
+
+    ''' <summary>
     ''' The boxes' trimmed texts joined with commas. An empty or non-numeric box is reported and
     ''' gives "".
     ''' </summary>

@@ -16,39 +16,18 @@ Partial Public Class frmwfyAdd
     End Sub
 
     ''' <summary>
-    ''' Lays out the boxes for wftj tiers as frmWfzEdit does: each row past the first three of a
-    ''' section goes 22 pixels under the one before (labels from Label5 or Label19, boxes from
-    ''' txtWfyAddQpo or txtWfyAddZpo), the end section's first rows follow the start section's
-    ''' last, and the buttons the end section's last; one tier keeps the designer's layout. Then,
-    ''' as frmTfzAdd does, the start section is prefilled from the last line's end section.
+    ''' Lays out the boxes for wftj tiers as frmWfzEdit does; then, as frmTfzAdd does, the start
+    ''' section is prefilled from the last line's end section.
     ''' </summary>
     Private Sub frmwfyAdd_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim boxes() As TextBox = bpBoxes(Me, "txtWfyAdd", wftj, 10)
         Dim n As Integer = boxes.Length \ 2
-        Dim i As Integer
-        If n > 3 Then
-            Dim heads() As Label = {Label18, Label21, Label19}
-            For i = 3 To 2 * n - 1
-                If i >= n And i < n + 3 Then
-                    ' The end section's 里程 and first tier follow the start section's last row.
-                    heads(i - n).Top = Controls("lab" & boxes(n - 1).Name.Substring(3)).Top + 22 * (i - n + 1)
-                    boxes(i).Top = boxes(n - 1).Top + 22 * (i - n + 1)
-                Else
-                    Dim lab As Control = Controls("lab" & boxes(i).Name.Substring(3))
-                    lab.Top = If(i < n, Label5, Label19).Top + 22 * (i Mod n - 2)
-                    boxes(i).Top = boxes(If(i < n, 2, n + 2)).Top + 22 * (i Mod n - 2)
-                    lab.Visible = True
-                    boxes(i).Visible = True
-                End If
-            Next
-            butWfyAddOk.Top = Label19.Top + 22 * (n - 2)
-            butWfyAddCancel.Top = txtWfyAddZpo.Top + 22 * (n - 2) + 3
-        End If
+        bpLayout(Me, boxes, butWfyAddOk, butWfyAddCancel)
         Dim strd() As String = Split(IO.File.ReadAllText(AppPath & "参数文件\" & openFileName & "\右幅挖方参数.txt", System.Text.Encoding.Default), vbCrLf)
         If UBound(strd) > 0 Then
             ' The last line sits before the empty piece after the final CRLF.
             Dim ar() As String = Split(strd(UBound(strd) - 1), ",")
-            For i = 0 To n - 1
+            For i As Integer = 0 To n - 1
                 boxes(i).Text = ar(n + i)
                 boxes(n + i).Text = ""
             Next
