@@ -1,15 +1,12 @@
-Imports System.IO
-Imports System.Text
-
 Public Class frmCg
 
     Private Sub frmCg_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
         Dim arr() As String
-        Dim fs As New System.IO.FileStream(AppPath & "参数文件\" & openFileName & "\超高参数.txt", FileMode.Open)
+        Dim fs As New System.IO.FileStream(AppPath & "参数文件\" & openFileName & "\超高参数.txt", IO.FileMode.Open)
         lstCg.Items.Clear()
         '先读取所有信息
-        Dim sr As New StreamReader(fs, Encoding.Default)
+        Dim sr As New IO.StreamReader(fs, System.Text.Encoding.Default)
         Dim strtemp As String = sr.ReadToEnd.ToString
         sr.Close()
         fs.Close()
