@@ -316,6 +316,8 @@ Partial Module Calc
         '*************************************************************
         '*************************************************************
         '1.2读取断链参数文件
+        bDl = False
+        ddd = 0
         Try
             '判断文件的存在
             If System.IO.File.Exists(AppPath + "参数文件\" & openFileName + "\断链参数.txt") = True Then
@@ -336,8 +338,7 @@ Partial Module Calc
                     End If
                 End While
                 If n >= 0 Then
-                    ' ddd and bDl are set only when the file has data. This method never sets
-                    ' bDl back to False, and ddd otherwise keeps its old value.
+                    ' bDl and ddd were cleared above, so a project without breaks uses none.
                     ddd = n
                     ReDim dlq(n)
                     ReDim dlz(n)
@@ -364,7 +365,7 @@ Partial Module Calc
         ' already lost the earlier offsets, so it must be compared with these rebased bounds.
         ' Example: breaks 1000,1020 (dlc 20) and 2000,1990 (dlc -10) leave dlq(1) = 1980 and
         ' dlz(1) = 1970. dlc is left as read because it is a difference. This runs outside any
-        ' Try and uses whatever ddd holds; with ddd = 0 nothing changes.
+        ' Try; with ddd = 0 nothing changes.
         For i = 1 To ddd
             For j = i To 1 Step -1
                 dlq(i) = dlq(i) - dlc(j - 1)

@@ -10,7 +10,7 @@ Public Class frmHfjh
     End Sub
 
     ''' <summary>
-    ''' True after a successful calculation. Only then does Back copy x and y.
+    ''' True after a calculation that succeeded and no failed one since. Only then does Back copy x and y.
     ''' </summary>
     Dim jshs As Boolean
     Private Sub butHjjs_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butHjjs.Click
@@ -90,6 +90,7 @@ Public Class frmHfjh
         ' Catches that NaN, whatever the current culture calls it.
         If Double.IsNaN(x) Or Double.IsNaN(y) Then
             MsgBox("输入的数据无法交会！", , "注意")
+            jshs = False
             Exit Sub
         End If
         txtHjjgx.Text = intXS(x)

@@ -108,19 +108,24 @@ Public Class CalcTests
     End Sub
 
     <Fact>
-    Public Sub ResectionRefusesDistancesThatCannotMeetThenFindsTheStationAndBackCopiesIt()
+    Public Sub ResectionFindsTheStationAndBackCopiesItButNotAfterDistancesThatCannotMeet()
         OpenExample()
-        Main.MenuItem6.PerformClick() ' 工具→后方交会
-        Dim f = Shown(Of frmHfjh)()
-        f.comCdo.SelectedIndex = 0 : f.comCdt.SelectedIndex = 1
-        f.txtHjjlo.Text = "10" : f.txtHjjlt.Text = "10" ' the two points lie 282.8 apart
-        Answer(Sub() f.butHjjs.PerformClick())
-        Assert.Equal({"注意:输入的数据无法交会！"}, Messages)
-        f.txtHjjlo.Text = "100" : f.txtHjjlt.Text = "223.6068"
-        f.butHjjs.PerformClick()
-        Assert.Equal({"1200.000", "1200.000"}, {f.txtHjjgx.Text, f.txtHjjgy.Text})
-        f.butHjBack.PerformClick()
-        Assert.Equal({"1200", "1200"}, {Main.txtCzX.Text, Main.txtCzY.Text})
+        Main.txtCzX.Text = "1" : Main.txtCzY.Text = "2"
+        For Each fails In {True, False}
+            Main.MenuItem6.PerformClick() ' 工具→后方交会
+            Dim f = Shown(Of frmHfjh)()
+            f.comCdo.SelectedIndex = 0 : f.comCdt.SelectedIndex = 1
+            f.txtHjjlo.Text = "100" : f.txtHjjlt.Text = "223.6068"
+            f.butHjjs.PerformClick()
+            Assert.Equal({"1200.000", "1200.000"}, {f.txtHjjgx.Text, f.txtHjjgy.Text})
+            If fails Then
+                f.txtHjjlo.Text = "10" : f.txtHjjlt.Text = "10" ' the two points lie 282.8 apart
+                Answer(Sub() f.butHjjs.PerformClick())
+                Assert.Equal({"注意:输入的数据无法交会！"}, Messages)
+            End If
+            f.butHjBack.PerformClick()
+            Assert.Equal(If(fails, {"1", "2"}, {"1200", "1200"}), {Main.txtCzX.Text, Main.txtCzY.Text})
+        Next
     End Sub
 
     <Fact>

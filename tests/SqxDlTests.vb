@@ -110,4 +110,23 @@ Public Class SqxDlTests
         Assert.Equal(before, Directory.GetFiles(AppPath & "参数文件/A").Select(Function(p) File.ReadAllText(p)).ToList())
         Assert.Equal({"1000,1030", "2000,1990"}, EditData(Of frmDl)("A", Function(d) d.rbutDataDl).lstDl.Items.Cast(Of String))
     End Sub
+
+    <Fact>
+    Public Sub StakesUseNoChainBreakInAProjectWithoutOneOrAfterTheOnlyOneIsDeleted()
+        Fresh()
+        ExampleProject("A")
+        WriteLines("A", "断链参数.txt", "50,55")
+        ExampleProject("B")
+        OpenProject("A")
+        Assert.StartsWith("1076.000,1057.000,", Stake("100")) ' 100 after the break is 95 on the line
+        OpenProject("B")
+        Assert.StartsWith("1080.000,1060.000,", Stake("100"))
+        OpenProject("A")
+        Assert.StartsWith("1076.000,1057.000,", Stake("100"))
+        Dim list = EditData(Of frmDl)("A", Function(d) d.rbutDataDl)
+        list.lstDl.SelectedIndex = 0
+        Answer(Sub() list.MenuItem3.PerformClick(), DialogResult.Yes) ' 删除
+        list.MenuItem5.PerformClick() ' 返回
+        Assert.StartsWith("1080.000,1060.000,", Stake("100"))
+    End Sub
 End Class

@@ -10,7 +10,7 @@ Friend Module Ui
         End Get
     End Property
 
-    ''' <summary>As at a new start: a new main window alone, the data folder a new empty one, no chain breaks loaded.</summary>
+    ''' <summary>As at a new start: a new main window alone, the data folder a new empty one.</summary>
     Friend Sub Fresh()
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Dispose()
@@ -18,7 +18,6 @@ Friend Module Ui
         Main.Show()
         AppPath = Path.Combine(Path.GetTempPath(), "survey-tests", Guid.NewGuid().ToString("N")) & "/"
         Directory.CreateDirectory(AppPath)
-        bDl = False : ddd = 0
     End Sub
 
     ''' <summary>The newest open form of type T.</summary>
