@@ -275,9 +275,9 @@ Partial Module Calc
             If System.IO.File.Exists(AppPath + "参数文件\" & openFileName + "\导线点参数.txt") = True Then
                 '打开文件,文件流指针为document
                 Dim document As New System.IO.FileStream(AppPath + "参数文件\" & openFileName + "\导线点参数.txt", IO.FileMode.Open)
-                ' This file alone is decoded as ASCII; the others use Encoding.Default, the
-                ' system code page.
-                Dim reader As New System.IO.StreamReader(document, System.Text.Encoding.ASCII)
+                ' Like the others, this file is decoded with Encoding.Default, the system
+                ' code page.
+                Dim reader As New System.IO.StreamReader(document, System.Text.Encoding.Default)
                 '将目标文本展开到Args列表中
                 Dim Args() As String = Split(reader.ReadToEnd().ToString, vbCrLf)
                 reader.Close()
@@ -655,7 +655,7 @@ Partial Module Calc
                         sy(zbiii) = 0
                         sr(zbiii) = 0
                         sh(zbiii) = 0
-                        sn(zbiii) = clacJD_xs(jdx(m - 1) - jdx(m - 2), jdy(m - 1) - jdy(m - 2))
+                        sn(zbiii) = clacJD_xs(jdx(m) - jdx(m - 1), jdy(m) - jdy(m - 1))
                     Else
                         ' Element format: one line per element, plus an extra end record at
                         ' zbiii = n + 1.
@@ -854,9 +854,9 @@ Partial Module Calc
                         cu(i) = Array(2) / 100
                         ' cz is 0 when the two averages are equal, 2 when the cf side average
                         ' is larger, and otherwise 1.
-                        If (cf(i) + Array(4)) / 2 = (cu(i) + Array(5)) / 2 Then
+                        If (cf(i) + Array(4) / 100) / 2 = (cu(i) + Array(5) / 100) / 2 Then
                             cz(i) = 0
-                        ElseIf (cf(i) + Array(4)) / 2 > (cu(i) + Array(5)) / 2 Then
+                        ElseIf (cf(i) + Array(4) / 100) / 2 > (cu(i) + Array(5) / 100) / 2 Then
                             cz(i) = 2
                         Else
                             cz(i) = 1
@@ -868,9 +868,9 @@ Partial Module Calc
                     ck(ccc) = Array(3)
                     cf(ccc) = Array(4) / 100
                     cu(ccc) = Array(5) / 100
-                    If (cf(ccc) + Array(4)) / 2 = (cu(ccc) + Array(5)) / 2 Then
+                    If (cf(ccc) + Array(4) / 100) / 2 = (cu(ccc) + Array(5) / 100) / 2 Then
                         cz(ccc) = 0
-                    ElseIf (cf(ccc) + Array(4)) / 2 > (cu(ccc) + Array(5)) / 2 Then
+                    ElseIf (cf(ccc) + Array(4) / 100) / 2 > (cu(ccc) + Array(5) / 100) / 2 Then
                         cz(ccc) = 2
                     Else
                         cz(ccc) = 1
