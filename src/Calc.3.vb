@@ -2,7 +2,7 @@ Partial Module Calc
     Public Function clacJD(ByVal x As Double, ByVal y As Double) As Double
         Dim JD As Double
         If x = 0 Then
-            JD = 90 * (y / Math.Abs(y))
+            JD = 90 * Math.Sign(y)
         Else
             ' 90*(1 - sign of x) adds 0 for positive x and 180 for negative x, e.g. x=-1, y=1
             ' gives 180-45=135.
@@ -16,7 +16,7 @@ Partial Module Calc
     Public Function clacJD_xs(ByVal x As Double, ByVal y As Double) As Double '计算角度
         Dim JD As Double
         If x = 0 Then
-            JD = 90 * (y / Math.Abs(y))
+            JD = 90 * Math.Sign(y)
         Else
             JD = 90 * (1 - x / Math.Abs(x)) + Math.Atan(y / x) * 180 / Math.PI
         End If

@@ -35,6 +35,9 @@ Public Class CalcTests
         Assert.Single(saved)
         Assert.StartsWith("放样里程300,夹角中,偏距0,方位角351度52分12秒,距离141.421,X：1240.000,Y：1180.000,设计高程102.316,切线方位角36度52分12秒,保存时间", saved(0))
         Assert.False(Main.butFySave.Enabled)
+        Main.txtCzX.Text = "1240" : Main.txtCzY.Text = "1180" ' the station stands on the stake
+        Stake("300")
+        Assert.Equal({"0度00分00秒", "0.000"}, {Main.txtFyfwj.Text, Main.txtFyjl.Text})
     End Sub
 
     <Fact>
