@@ -64,9 +64,9 @@ Partial Module Calc
                 x = sx(f - 1)
                 y = sy(f - 1)
                 ' The first foot point is the start of the chosen element, with its chainage and
-                ' stored direction.
+                ' its direction in degrees.
                 k = slc(f - 1)
-                o = sn(f - 1)
+                o = DEG(sn(f - 1))
                 fwj = sn(f - 1)
             End If
             Do While True
