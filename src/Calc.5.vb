@@ -86,7 +86,7 @@ Module Calc
         ''最后一个变坡点之后
         pd1 = (bg(sss - 1) - bg(sss - 2)) / (glc(sss - 1) - glc(sss - 2))
         pd2 = (bg(sss) - bg(sss - 1)) / (glc(sss) - glc(sss - 1))
-        qxT = Math.Abs((pd2 - pd1) * rg(i) / 2)
+        qxT = Math.Abs((pd2 - pd1) * rg(sss - 1) / 2)
         ' Past the end of the last curve, the elevation is taken on the final grade from bg(sss -
         ' 1), replacing any value from the loop.
         If k >= glc(sss - 1) + qxT Then zbgc = (k - glc(sss - 1)) * pd2 + bg(sss - 1)
@@ -267,6 +267,7 @@ Module Calc
             ''计算结果与目标点的偏差
             fsPdqx = Math.Sqrt((x - fx) ^ 2 + (y - fy) ^ 2)
         Catch ex As Exception
+            Throw
         End Try
     End Sub
 
