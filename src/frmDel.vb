@@ -47,7 +47,13 @@ Public Class frmDel
         Return1 = MsgBox("确定要删除线路参数？", 4 + 32 + 256, "注意")
         If Return1 = 6 Then
             ' The folder name is the list text itself, and True deletes everything inside it.
-            System.IO.Directory.Delete(AppPath & "参数文件\" & Me.lstProject.Text, True)
+            If System.IO.Directory.Exists(AppPath & "参数文件\" & Me.lstProject.Text) Then
+                Try
+                    System.IO.Directory.Delete(AppPath & "参数文件\" & Me.lstProject.Text, True)
+                Catch ex As Exception
+                    MsgBox("删除项目文件夹出错！", 0 + 0, "错误") : Exit Sub
+                End Try
+            End If
             ' The list row matches the file line because rows were added in file order.
             delTxt(AppPath & "参数文件\项目名称.txt", Me.lstProject.SelectedIndex)
             ' Reloading makes the list match the shortened file.

@@ -55,6 +55,10 @@ Public Class ProjectTests
         Assert.Equal({"B"}, f.lstProject.Items.Cast(Of String))
         Assert.False(Directory.Exists(AppPath & "参数文件/A"))
         Assert.Equal("B" & vbCrLf, File.ReadAllText(AppPath & "参数文件/项目名称.txt"))
+        Directory.Delete(AppPath & "参数文件/B", True) ' its folder already gone
+        f.lstProject.SelectedItem = "B"
+        Answer(Sub() f.butOk.PerformClick(), DialogResult.Yes)
+        Assert.Empty(f.lstProject.Items)
     End Sub
 
     <Fact>
