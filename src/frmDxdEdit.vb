@@ -26,6 +26,11 @@ Public Class frmDxdEdit
             MsgBox("坐标不能为空！", MsgBoxStyle.OkOnly, "提示")
             Exit Sub
         End If
+        '判断点号和坐标中是否含有逗号
+        If dName.Contains(",") Or dX.Contains(",") Or dY.Contains(",") Then
+            MsgBox("点号和坐标不能包含逗号！", MsgBoxStyle.OkOnly, "提示")
+            Exit Sub
+        End If
         '判断是数字并且字符串不为空
         If IsNumeric(dX) And IsNumeric(dY) Then
             '鼠标指针状态开始
