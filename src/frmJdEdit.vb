@@ -33,8 +33,9 @@ Public Class frmJdEdit
             MsgBox("曲线半径不能为空！", , "提示")
             Exit Sub
         End If
-        ' The point number only has to be non-empty; the other five must be numeric.
-        If IsNumeric(x) And IsNumeric(y) And IsNumeric(o1) And IsNumeric(o2) And IsNumeric(bj) Then
+        ' The point number only has to be non-empty; the other five must be numeric, without the
+        ' commas that separate the fields.
+        If IsNumeric(x) And IsNumeric(y) And IsNumeric(o1) And IsNumeric(o2) And IsNumeric(bj) And InStr(x & y & o1 & o2 & bj, ",") = 0 Then
             System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
             ' The six values are joined in the same order frmJdEdit_Load splits them, at the same
             ' Calc.lstIndex it read from, so changing either order corrupts the record.

@@ -41,6 +41,10 @@ Public Class PqxTests
         list.MenuItem2.PerformClick() ' 修改 an intersection
         Dim edit = Shown(Of frmJdEdit)()
         Assert.Equal("JD1,1400,1300,50,50,250", String.Join(",", {edit.txtJdEditJdh.Text, edit.txtJdEditX.Text, edit.txtJdEditY.Text, edit.txtJdEditHqO.Text, edit.txtJdEditHqT.Text, edit.txtJdEditBj.Text}))
+        edit.txtJdEditX.Text = "1,400" ' numeric, but a comma would split the record
+        Answer(Sub() edit.butJdEditOK.PerformClick())
+        Assert.Equal({"提示:数据应为数字！"}, Messages)
+        edit.txtJdEditX.Text = "1400"
         edit.txtJdEditBj.Text = "300"
         edit.butJdEditOK.PerformClick()
         list = Shown(Of frmJdPqx)()
