@@ -23,7 +23,7 @@ Public Class frmJdQdAdd
             Exit Sub
         End If
         ' All three values are checked before the file is opened, so invalid input writes nothing.
-        If IsNumeric(qdlc) And IsNumeric(qdx) And IsNumeric(qdy) Then
+        If IsNumeric(qdlc) And IsNumeric(qdx) And IsNumeric(qdy) And InStr(qdlc & qdx & qdy, ",") = 0 Then
             Cursor.Current = Cursors.WaitCursor
             ' Opened in append mode with the system ANSI code page, so each accepted point adds
             ' one line and earlier lines are kept.
