@@ -25,7 +25,7 @@ Public Class frmJdQdEdit
             MsgBox("Y坐标不能为空！", vbOKOnly, "提示")
             Exit Sub
         End If
-        If IsNumeric(QdLc) And IsNumeric(QdX) And IsNumeric(QdY) Then
+        If IsNumeric(QdLc) And IsNumeric(QdX) And IsNumeric(QdY) And InStr(QdLc & QdX & QdY, ",") = 0 Then
             '创建鼠标漏斗
             Cursor.Current = Cursors.WaitCursor
 
