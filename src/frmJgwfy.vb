@@ -68,8 +68,8 @@ Public Class frmJgwfy
                                                     Else
                                                         dJj = Me.txtJfyJj.Text.Trim
                                                         ' A negative angle is moved into the positive
-                                                        ' half-turn, so -60 becomes 120.
-                                                        If dJj < 0 Then dJj = dJj + 180
+                                                        ' half-turn, so -60 becomes 120 and -30.3 becomes 149.3.
+                                                        If dJj < 0 Then dJj = DMS(180 - DEG(-dJj))
                                                     End If
                                                 End If
                                                 ' The running distance starts from the absolute

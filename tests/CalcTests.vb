@@ -108,6 +108,12 @@ Public Class CalcTests
             Assert.EndsWith("X坐标：1229.000  Y坐标：1178.000", lines(3))
             Assert.Equal(" 切线方位角：36度52分12秒", lines(4))
         Next
+        f.txtJfyJj.Text = "149.3" ' 149°30'
+        f.butJfyCalc.PerformClick()
+        Dim skewed = f.txtJfyJg.Text
+        f.txtJfyJj.Text = "-30.3" ' -30°30', the same line turned half a turn
+        f.butJfyCalc.PerformClick()
+        Assert.Equal(skewed, f.txtJfyJg.Text)
     End Sub
 
     <Fact>
