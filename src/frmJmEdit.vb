@@ -34,7 +34,7 @@ Public Class frmJmEdit
 
         ' Only reached once no field is empty; if any single value fails IsNumeric, nothing is
         ' written.
-        If IsNumeric(qdlc) = True And IsNumeric(zdlc) = True And IsNumeric(x1) = True And IsNumeric(y1) = True And IsNumeric(fwj) = True And IsNumeric(qdr) = True And IsNumeric(zdr) = True Then
+        If IsNumeric(qdlc) = True And IsNumeric(zdlc) = True And IsNumeric(x1) = True And IsNumeric(y1) = True And IsNumeric(fwj) = True And IsNumeric(qdr) = True And IsNumeric(zdr) = True And InStr(qdlc & zdlc & x1 & y1 & fwj & qdr & zdr, ",") = 0 Then
             Cursor.Current = Cursors.WaitCursor
             ' Fields are written in the same order that frmJmEdit_Load reads indices 0 to 6, so
             ' changing one order means changing both.
