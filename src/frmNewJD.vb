@@ -33,7 +33,7 @@ Public Class frmNewJD
             MsgBox("曲线半径不能为空！", vbDefaultButton1, "提示")
         Else
             ' The point number is not checked, so it may be non-numeric.
-            If IsNumeric(jdX) And IsNumeric(jdY) And IsNumeric(hqothl) And IsNumeric(hqttlcd) And IsNumeric(bj) Then
+            If IsNumeric(jdX) And IsNumeric(jdY) And IsNumeric(hqothl) And IsNumeric(hqttlcd) And IsNumeric(bj) And InStr(jdX + jdY + hqothl + hqttlcd + bj, ",") = 0 Then
                 Cursor.Current = Cursors.WaitCursor
                 ' A negative lstIndex appends to the end of the file; otherwise the record is
                 ' inserted at lstIndex.
