@@ -200,10 +200,12 @@ Public Class frmPlfy
             Calc.plfylc = Calc.plfylc + Calc.bc
             If Calc.bc < 0 Then
                 If Calc.plfylc < zdlc Then
+                    Calc.plfylc = Calc.plfylc - Calc.bc
                     MsgBox("已到达终点里程！", MsgBoxStyle.OkOnly, "注意") : Exit Sub
                 End If
             Else
                 If Calc.plfylc > zdlc Then
+                    Calc.plfylc = Calc.plfylc - Calc.bc
                     MsgBox("已到达终点里程！", MsgBoxStyle.OkOnly, "注意") : Exit Sub
                 End If
             End If
@@ -223,10 +225,12 @@ Public Class frmPlfy
             Calc.plfylc = Calc.plfylc - Calc.bc
             If Calc.bc < 0 Then
                 If Calc.plfylc > qdlc Then
+                    Calc.plfylc = Calc.plfylc + Calc.bc
                     MsgBox("已到达起点里程！", MsgBoxStyle.OkOnly, "注意") : Exit Sub
                 End If
             Else
                 If Calc.plfylc < qdlc Then
+                    Calc.plfylc = Calc.plfylc + Calc.bc
                     MsgBox("已到达起点里程！", MsgBoxStyle.OkOnly, "注意") : Exit Sub
                 End If
             End If
@@ -295,7 +299,7 @@ Public Class frmPlfy
         " 切线方位角：" & frmMain.txtFyQxfwj.Text & _
         " 设计高程：" & Int((Calc.fygc + 0.0005) * 1000) / 1000 - fyhd
 
-        ' The offset lines are only rebuilt when the offset is non-zero.
+        ' The offset lines are only built when the offset is non-zero, and blank otherwise.
         If pj <> 0 Then '偏距不等零时显示
             If jj = 0 Then '夹角等零时（直线）计算语句
                 Calc.fskg = False
@@ -342,6 +346,9 @@ Public Class frmPlfy
                     " 设计高程：" & Int((Calc.fygc + 0.0005) * 1000) / 1000 - fyhd
                 strYb = ""
             End If
+        Else
+            strZb = ""
+            strYb = ""
         End If
 
         txtFyjg.Text = strZz + vbNewLine + strZb + vbNewLine + strYb

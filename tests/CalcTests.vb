@@ -87,9 +87,19 @@ Public Class CalcTests
         f.butFyNext.PerformClick()
         Assert.Contains("K0+300.000 中桩 方位角：351度52分12秒 距离：141.421 X：1240.000 Y：1180.000 切线方位角：36度52分12秒 设计高程：102.816", f.txtFyjg.Text)
         Answer(Sub() f.butFyNext.PerformClick())
+        Answer(Sub() f.butFyNext.PerformClick())
         Assert.Equal({"注意:已到达终点里程！"}, Messages)
         f.butPlFrort.PerformClick()
-        Assert.Contains("X：1240.000 Y：1180.000", f.txtFyjg.Text)
+        Assert.StartsWith("K0+280.000 中桩", f.txtFyjg.Text)
+        Answer(Sub() f.butPlFrort.PerformClick())
+        Answer(Sub() f.butPlFrort.PerformClick())
+        Assert.Equal({"注意:已到达起点里程！"}, Messages)
+        f.butFyNext.PerformClick()
+        Assert.StartsWith("K0+300.000 中桩", f.txtFyjg.Text)
+        f.txtPlpj.Text = ""
+        f.butFyNext.PerformClick()
+        Assert.StartsWith("K0+280.000 中桩", f.txtFyjg.Text)
+        Assert.DoesNotContain("米 方位角", f.txtFyjg.Text)
     End Sub
 
     <Fact>
