@@ -13,6 +13,12 @@ Public Class frmZp
             Exit Sub
 
         End If
+        If Not IsNumeric(txtPdlc.Text.Trim) Or Not IsNumeric(txtPdgc.Text.Trim) Or Not IsNumeric(txtJzkd.Text.Trim) Or Not IsNumeric(txtZpsc.Text.Trim) Or Not IsNumeric(txtZpsd.Text.Trim) _
+            Or (txtZppk.Text.Trim <> "" And Not IsNumeric(txtZppk.Text.Trim)) Or (txtZpxc.Text.Trim <> "" And Not IsNumeric(txtZpxc.Text.Trim)) _
+            Or (txtZpxd.Text.Trim <> "" And Not IsNumeric(txtZpxd.Text.Trim)) Or (txtZpgd.Text.Trim <> "" And Not IsNumeric(txtZpgd.Text.Trim)) Then
+            MsgBox("输入的参数必须为数字！", MsgBoxStyle.OkOnly, "注意")
+            Exit Sub
+        End If
         Calc.zplc = CDbl(txtPdlc.Text.Trim)
         Calc.zpgc = CDbl(txtPdgc.Text.Trim)
         Calc.zpkd = CDbl(txtJzkd.Text.Trim)

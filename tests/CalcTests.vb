@@ -152,7 +152,10 @@ Public Class CalcTests
         OpenExample()
         Main.MenuItem8.PerformClick() ' 工具→桥台锥坡放样
         Dim f = Shown(Of frmZp)()
-        f.txtPdlc.Text = "300" : f.txtPdgc.Text = "100" : f.txtJzkd.Text = "5" : f.txtZpsc.Text = "1.5" : f.txtZpsd.Text = "1"
+        f.txtPdlc.Text = "300" : f.txtPdgc.Text = "100" : f.txtJzkd.Text = "5a" : f.txtZpsc.Text = "1.5" : f.txtZpsd.Text = "1"
+        Answer(Sub() f.butZpNext.PerformClick())
+        Assert.Equal({"注意:输入的参数必须为数字！"}, Messages)
+        f.txtJzkd.Text = "5"
         f.butZpNext.PerformClick()
         Dim fy = Shown(Of frmZpfy)()
         fy.txtZpx.Text = "1226" : fy.txtZpy.Text = "1182" : fy.txtZpz.Text = "98" ' chainage 290, 10 m right, 2 m down
