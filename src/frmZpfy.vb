@@ -15,7 +15,7 @@ Public Class frmZpfy
     Private Sub butZpfyCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butZpfyCalc.Click
         Dim zpyz1, zpgc1, zpjl1, zpcz1, p1, q1, cd, xlj, jl, jgcz, jgdz, jgzz, fwj, bfb As Double
 
-        If txtZpx.Text.Trim() = "" Or txtZpy.Text.Trim() = "" Or txtZpz.Text.Trim() = "" Then
+        If txtZpx.Text.Trim() = "" Or txtZpy.Text.Trim() = "" Or txtZpz.Text.Trim() = "" Or Not IsNumeric(txtZpx.Text.Trim()) Or Not IsNumeric(txtZpy.Text.Trim()) Or Not IsNumeric(txtZpz.Text.Trim()) Then
             MsgBox("请输入完整数据！", , "注意")
         Else
             zpyz1 = CDbl(txtZpx.Text.Trim())
@@ -31,7 +31,7 @@ Public Class frmZpfy
             cd = zpjl1 - q1
 
             jl = Math.Sqrt(xlj * xlj + cd * cd)
-            If cd = 0 Then
+            If cd = 0 And xlj = 0 Then
                 ' Rounds half up to three decimals: 1.2345 becomes 1.235, and -1.2345 becomes
                 ' -1.234.
                 jgzz = Math.Floor((zpcz1 + 0.0005) * 1000) / 1000

@@ -161,5 +161,16 @@ Public Class CalcTests
         fy.txtZpx.Text = "1226" : fy.txtZpy.Text = "1182" : fy.txtZpz.Text = "98" ' chainage 290, 10 m right, 2 m down
         fy.butZpfyCalc.PerformClick()
         Assert.Equal({"里程增大10米", "内移2米"}, {fy.txtZpjgdz.Text, fy.txtZpjgcz.Text})
+
+        WriteLines("A", "平曲线参数.txt", "0,1000,1000", "JD1,1400,1000,50,50,300", "1700,1300") ' due north up to 250
+        OpenProject("A")
+        Main.MenuItem8.PerformClick()
+        f = Shown(Of frmZp)()
+        f.txtPdlc.Text = "200" : f.txtPdgc.Text = "100" : f.txtJzkd.Text = "5" : f.txtZpsc.Text = "1.5" : f.txtZpsd.Text = "1"
+        f.butZpNext.PerformClick()
+        fy = Shown(Of frmZpfy)()
+        fy.txtZpx.Text = "1190" : fy.txtZpy.Text = "1000" : fy.txtZpz.Text = "98" ' on the axis at chainage 190
+        fy.butZpfyCalc.PerformClick()
+        Assert.Equal({"里程增大10米", "外移8米"}, {fy.txtZpjgdz.Text, fy.txtZpjgcz.Text})
     End Sub
 End Class
