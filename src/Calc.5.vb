@@ -564,7 +564,7 @@ Module Calc
             If box.Text.Trim = "" Then
                 MsgBox("参数不能为空！", , "注意")
                 Return ""
-            ElseIf Not IsNumeric(box.Text.Trim) Then
+            ElseIf Not IsNumeric(box.Text.Trim) Or InStr(box.Text, ",") > 0 Then
                 MsgBox("参数应为数字！", , "提示")
                 Return ""
             End If

@@ -50,7 +50,7 @@ Public Class frmCgAdd
 
         '判断是否为数字
         If IsNumeric(strCgAddQd) And IsNumeric(strCgAddQdz) And IsNumeric(strCgAddQdy) And IsNumeric(strCgAddZd) And _
-            IsNumeric(strCgAddZdz) And IsNumeric(strCgAddZdy) = True Then
+            IsNumeric(strCgAddZdz) And IsNumeric(strCgAddZdy) = True And InStr(strCgAddQd & strCgAddQdz & strCgAddQdy & strCgAddZd & strCgAddZdz & strCgAddZdy, ",") = 0 Then
             Cursor.Current = Cursors.WaitCursor         '等待状态
 
             'lstIndex<0追加，否则插入

@@ -60,7 +60,7 @@ Public Class frmCgEdit
             End If
         End If
 
-        If IsNumeric(strCgEditQd) And IsNumeric(strCgEditQdz) And IsNumeric(strCgEditQdy) And IsNumeric(strCgEditZd) And IsNumeric(strCgEditZdz) And IsNumeric(strCgEditZdy) Then
+        If IsNumeric(strCgEditQd) And IsNumeric(strCgEditQdz) And IsNumeric(strCgEditQdy) And IsNumeric(strCgEditZd) And IsNumeric(strCgEditZdz) And IsNumeric(strCgEditZdy) And InStr(strCgEditQd & strCgEditQdz & strCgEditQdy & strCgEditZd & strCgEditZdz & strCgEditZdy, ",") = 0 Then
             Cursor.Current = Cursors.WaitCursor
             ' Fields are joined in the same order the Load handler splits them (indices 0 to 5),
             ' so both must change together. The trimmed text is stored as typed rather than the

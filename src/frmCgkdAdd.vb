@@ -93,7 +93,7 @@ Public Class frmCgkdAdd
             If IsNumeric(lw) And IsNumeric(rw) AndAlso qd >= zd Then
                 MsgBox("起点里程不能大于或等于终点里程！", , "提示")
             Else
-                If IsNumeric(lw) And IsNumeric(rw) And IsNumeric(qzlj) And IsNumeric(qylj) And IsNumeric(qzlj1) And IsNumeric(qylj1) And IsNumeric(zzlj) And IsNumeric(zylj) And IsNumeric(zzlj1) And IsNumeric(zylj1) And IsNumeric(fgd) And IsNumeric(ljpd) Then
+                If IsNumeric(lw) And IsNumeric(rw) And IsNumeric(qzlj) And IsNumeric(qylj) And IsNumeric(qzlj1) And IsNumeric(qylj1) And IsNumeric(zzlj) And IsNumeric(zylj) And IsNumeric(zzlj1) And IsNumeric(zylj1) And IsNumeric(fgd) And IsNumeric(ljpd) And InStr(lw & rw & qzlj & qylj & qzlj1 & qylj1 & zzlj & zylj & zzlj1 & zylj1 & fgd & ljpd, ",") = 0 Then
                     System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
                     If lstIndex < 0 Then
                         ' Append mode puts the new record last, which is the line the next prefill

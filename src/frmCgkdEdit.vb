@@ -45,7 +45,7 @@ Public Class frmCgkdEdit
                 MsgBox("起点里程不能大于或等于终点里程！", , "提示")
                 Exit Sub
             Else
-                If IsNumeric(strQd) And IsNumeric(strZd) And IsNumeric(strQzl) And IsNumeric(strQyl) And IsNumeric(strQzj) And IsNumeric(strQyj) And IsNumeric(strZzl) And IsNumeric(strZyl) And IsNumeric(strzzj) And IsNumeric(strzyj) And IsNumeric(strfgd) And IsNumeric(strljpd) Then
+                If IsNumeric(strQd) And IsNumeric(strZd) And IsNumeric(strQzl) And IsNumeric(strQyl) And IsNumeric(strQzj) And IsNumeric(strQyj) And IsNumeric(strZzl) And IsNumeric(strZyl) And IsNumeric(strzzj) And IsNumeric(strzyj) And IsNumeric(strfgd) And IsNumeric(strljpd) And InStr(strQd & strZd & strQzl & strQyl & strQzj & strQyj & strZzl & strZyl & strzzj & strzyj & strfgd & strljpd, ",") = 0 Then
                     Cursor.Current = Cursors.WaitCursor
                     ' The record is written as twelve comma-joined fields in the order frmCgkdAdd
                     ' writes and getData reads: start, end, median, four start widths, four end

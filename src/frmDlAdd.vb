@@ -15,7 +15,7 @@ Public Class frmDlAdd
             MsgBox("去向里程不能为空！", , "提示")
             Exit Sub
         End If
-        If IsNumeric(lcQd) = True And IsNumeric(lcZd) = True Then
+        If IsNumeric(lcQd) = True And IsNumeric(lcZd) = True And InStr(lcQd & lcZd, ",") = 0 Then
             Cursor.Current = Cursors.WaitCursor
             ' A negative lstIndex means no row is chosen, so the record is appended and more may
             ' follow; otherwise it is inserted at that row and the list returns.

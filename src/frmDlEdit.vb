@@ -19,7 +19,7 @@ Public Class frmDlEdit
             MsgBox("去向里程不能为空！", , "提示")
             Exit Sub
         End If
-        If IsNumeric(lcQd) = True And IsNumeric(lcZd) = True Then
+        If IsNumeric(lcQd) = True And IsNumeric(lcZd) = True And InStr(lcQd & lcZd, ",") = 0 Then
             Cursor.Current = Cursors.WaitCursor
             ' Overwrites row lstIndex with the same comma-joined form that Load splits, so the two
             ' must stay in step.

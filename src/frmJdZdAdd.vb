@@ -22,7 +22,7 @@ Public Class frmJdZdAdd
             MsgBox("Y坐标不能为空！", vbOKOnly, "提示")
             Exit Sub
         End If
-        If IsNumeric(ZdX) And IsNumeric(ZdY) Then
+        If IsNumeric(ZdX) And IsNumeric(ZdY) And InStr(ZdX & ZdY, ",") = 0 Then
             '创建鼠标漏斗
             Cursor.Current = Cursors.WaitCursor
 

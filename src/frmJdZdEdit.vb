@@ -12,7 +12,7 @@ Public Class frmJdZdEdit
             Exit Sub
         End If
         ' Both values must be numeric; otherwise nothing is written.
-        If IsNumeric(strX) And IsNumeric(strY) Then
+        If IsNumeric(strX) And IsNumeric(strY) And InStr(strX & strY, ",") = 0 Then
             System.Windows.Forms.Cursor.Current = Cursors.WaitCursor
             ' Saved as "X,Y", the same comma-separated form the Load handler splits, into the
             ' entry picked by Calc.lstIndex.

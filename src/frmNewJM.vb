@@ -37,7 +37,7 @@ Public Class frmNewJM
         ElseIf tempStrZdr = "" Then
             MsgBox("终点半径不能为空！", , "提示")
             Exit Sub
-        ElseIf IsNumeric(tempStrQdlc) And IsNumeric(tempStrZdlc) And IsNumeric(tempStrX) And IsNumeric(tempStrY) And IsNumeric(tempStrFwj) And IsNumeric(tempStrQdr) And IsNumeric(tempStrZdr) Then
+        ElseIf IsNumeric(tempStrQdlc) And IsNumeric(tempStrZdlc) And IsNumeric(tempStrX) And IsNumeric(tempStrY) And IsNumeric(tempStrFwj) And IsNumeric(tempStrQdr) And IsNumeric(tempStrZdr) And InStr(tempStrQdlc & tempStrZdlc & tempStrX & tempStrY & tempStrFwj & tempStrQdr & tempStrZdr, ",") = 0 Then
             Cursor.Current = Cursors.WaitCursor
         Else
             MsgBox("参数应为数字！", , "提示")

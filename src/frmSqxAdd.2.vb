@@ -26,7 +26,7 @@ Public Class frmSqxEdit
             Exit Sub
         End If
         ' Text that passes IsNumeric is saved as typed, without reformatting.
-        If IsNumeric(qdlc) And IsNumeric(qdgc) And IsNumeric(qdzj) Then
+        If IsNumeric(qdlc) And IsNumeric(qdgc) And IsNumeric(qdzj) And InStr(qdlc & qdgc & qdzj, ",") = 0 Then
             Cursor.Current = Cursors.WaitCursor
             ' Field order chainage, elevation, radius must match the split in the Load handler;
             ' e.g. 1250.5, 105.32, 3000 gives "1250.5,105.32,3000".
@@ -74,7 +74,7 @@ Public Class frmSqxQdAdd
             MsgBox("起点高程不能为空！", , "提示")
             Exit Sub
         End If
-        If IsNumeric(qdlc) And IsNumeric(qdgc) Then
+        If IsNumeric(qdlc) And IsNumeric(qdgc) And InStr(qdlc & qdgc, ",") = 0 Then
             Cursor.Current = Cursors.WaitCursor
             ' True appends, so each start point adds a new line at the end of the file instead of
             ' replacing one.

@@ -27,7 +27,7 @@ Public Class frmSqxAdd
             MsgBox("竖曲线半径不能为空！", , "提示")
             Exit Sub
         End If
-        If IsNumeric(lc) And IsNumeric(gc) And IsNumeric(bj) Then '保存
+        If IsNumeric(lc) And IsNumeric(gc) And IsNumeric(bj) And InStr(lc & gc & bj, ",") = 0 Then '保存
             Cursor.Current = Cursors.WaitCursor
             ' A negative index means no list position was chosen, so the record is appended;
             ' otherwise it is inserted at that index.

@@ -23,7 +23,7 @@ Partial Public Class frmSqxQdEdit
             MsgBox("起点高程不能为空！", , "提示")
             Return
         End If
-        If IsNumeric(qdlc) And IsNumeric(qdgc) Then
+        If IsNumeric(qdlc) And IsNumeric(qdgc) And InStr(qdlc & qdgc, ",") = 0 Then
             Cursor.Current = Cursors.WaitCursor
             ' Index 0 is the same index Load reads with getTxt, stored as "chainage,elevation".
             ReplaceTxt(qdlc & "," & qdgc, AppPath & "参数文件\" & openFileName & "\竖曲线参数.txt", 0)

@@ -22,7 +22,7 @@ Partial Public Class frmSqxZdAdd
             MsgBox("终点高程不能为空！", , "提示")
             Return
         End If
-        If IsNumeric(zdlc) And IsNumeric(zdgc) Then
+        If IsNumeric(zdlc) And IsNumeric(zdgc) And InStr(zdlc & zdgc, ",") = 0 Then
             Cursor.Current = Cursors.WaitCursor
 
             ' Append mode leaves the start point in the file and adds the end point as a new line,

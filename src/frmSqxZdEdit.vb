@@ -11,7 +11,7 @@ Public Class frmSqxZdEdit
             MsgBox("终点高程不能为空！", , "提示")
             Exit Sub
         End If
-        If IsNumeric(zdlc) And IsNumeric(zdgc) Then
+        If IsNumeric(zdlc) And IsNumeric(zdgc) And InStr(zdlc & zdgc, ",") = 0 Then
             Cursor.Current = Cursors.WaitCursor
             ' Overwrites the line at lstIndex with the same comma-separated pair that the load
             ' step splits.
