@@ -6,7 +6,7 @@ Public Class frmDel
     Private Sub frmDel_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.lstProject.Items.Clear()
         Try
-            Dim aryClhscgj() As String
+            Dim aryPrjNames() As String
             Dim aryPrj As String
             Dim i As Integer
             Dim yhFilestream As System.IO.FileStream '文件流，所有的操作都以Byte为单位
@@ -14,18 +14,18 @@ Public Class frmDel
                 yhFilestream = New System.IO.FileStream(AppPath & "参数文件\项目名称.txt", System.IO.FileMode.Open) '定义并实例化文件流，打开指定文件
                 Dim yhstream As New System.IO.StreamReader(yhFilestream, System.Text.Encoding.Default) '定义读取流，以系统默认编码读取文件
                 aryPrj = yhstream.ReadToEnd.ToString  '将文件全部内容读取到字符串aryPrj中
-                aryClhscgj = Split(aryPrj, vbCrLf)
+                aryPrjNames = Split(aryPrj, vbCrLf)
                 yhstream.Close()     '关闭读取流
                 yhFilestream.Close()   '关闭流
                 ' Trailing empty lines are dropped from the list. An empty file takes i to -1, so
                 ' no items are added.
-                i = UBound(aryClhscgj)
-                Do While aryClhscgj(i) = ""
+                i = UBound(aryPrjNames)
+                Do While aryPrjNames(i) = ""
                     i = i - 1
                     If i < 0 Then Exit Do
                 Loop
                 For j As Integer = 0 To i
-                    Me.lstProject.Items.Add(aryClhscgj(j))
+                    Me.lstProject.Items.Add(aryPrjNames(j))
                 Next
             End If
         Catch ex As Exception

@@ -8,7 +8,7 @@ Public Class frmDl
     Private Sub frmDl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Cursor.Current = Cursors.WaitCursor
         Dim yhFilestream As New System.IO.FileStream(AppPath & "参数文件\" & OpenFileName & "\断链参数.txt", System.IO.FileMode.Open) '定义并实例化文件流，打开指定文件
-        Dim aryhscgj() As String
+        Dim aryDl() As String
         Dim yhstrall As String
         Dim i As Integer
         Me.lstDl.Items.Clear()
@@ -19,11 +19,11 @@ Public Class frmDl
         yhFilestream.Close()   '关闭流
         ' Each line must end with CrLf. "a" CrLf "b" CrLf splits into {"a","b",""}, so UBound 2
         ' lists rows 0 to 1. A last line without CrLf is not listed.
-        aryhscgj = Split(yhstrall, vbCrLf)
+        aryDl = Split(yhstrall, vbCrLf)
 
         If yhstrall <> "" Then
-            For i = 0 To UBound(aryhscgj) - 1
-                Me.lstDl.Items.Add(aryhscgj(i))
+            For i = 0 To UBound(aryDl) - 1
+                Me.lstDl.Items.Add(aryDl(i))
             Next
         End If
         Cursor.Current = Cursors.Default

@@ -142,8 +142,8 @@ Public Class frmSqx
             Exit Sub
         End If
         lstIndex = lstSqx.SelectedIndex '记录被选的行 主要用在删除行上 和 插入行上
-        Dim newForm44 As New frmSqxAdd
-        newForm44.Show()
+        Dim newForm As New frmSqxAdd
+        newForm.Show()
         Me.Dispose()
     End Sub
 
