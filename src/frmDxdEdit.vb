@@ -27,7 +27,7 @@ Public Class frmDxdEdit
             Exit Sub
         End If
         '判断点号和坐标中是否含有逗号
-        If dName.Contains(",") Or dX.Contains(",") Or dY.Contains(",") Then
+        If InStr(dName & dX & dY, ",") > 0 Then
             MsgBox("点号和坐标不能包含逗号！", MsgBoxStyle.OkOnly, "提示")
             Exit Sub
         End If

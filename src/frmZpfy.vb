@@ -15,7 +15,7 @@ Public Class frmZpfy
     Private Sub butZpfyCalc_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butZpfyCalc.Click
         Dim zpyz1, zpgc1, zpjl1, zpcz1, p1, q1, cd, xlj, jl, jgcz, jgdz, jgzz, fwj, bfb As Double
 
-        If txtZpx.Text.Trim() = "" Or txtZpy.Text.Trim() = "" Or txtZpz.Text.Trim() = "" Or Not IsNumeric(txtZpx.Text.Trim()) Or Not IsNumeric(txtZpy.Text.Trim()) Or Not IsNumeric(txtZpz.Text.Trim()) Then
+        If Not IsNumeric(txtZpx.Text.Trim()) Or Not IsNumeric(txtZpy.Text.Trim()) Or Not IsNumeric(txtZpz.Text.Trim()) Then
             MsgBox("请输入完整数据！", , "注意")
         Else
             zpyz1 = CDbl(txtZpx.Text.Trim())
