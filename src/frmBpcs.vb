@@ -101,7 +101,14 @@ Public Class frmBpcs
             MsgBox("读取其他参数错误！", MsgBoxStyle.OKOnly, "错误")
         End Try
 
-        ' FileMode.Open needs the file to exist, and this read is outside the Try above.
+        ' FileMode.Open needs the file to exist, and this read is outside the Try above, so a
+        ' missing file (its project deleted while 编辑项目 is open) closes the form instead, once
+        ' it has been shown.
+        If Not File.Exists(Calc.AppPath & "参数文件\" & Calc.openFileName & "\其他参数.txt") Then
+            MsgBox("读取其他参数错误！", MsgBoxStyle.OKOnly, "错误")
+            Me.BeginInvoke(New MethodInvoker(AddressOf Me.Dispose))
+            Exit Sub
+        End If
         Dim fs2 As New FileStream(Calc.AppPath & "参数文件\" & Calc.openFileName & "\其他参数.txt", FileMode.Open)
         Dim sr2 As New StreamReader(fs2, Encoding.Default)
 

@@ -20,6 +20,14 @@ Public Class frmNew
         ' per-project files it creates must match the other branch's list.
         If (Directory.Exists(Calc.AppPath & "参数文件") = False) Then '如果系统文件夹不存在
             Directory.CreateDirectory(Calc.AppPath & "参数文件")
+            ' The project folder is made before the name is listed, so a name that can't be a folder
+            ' name is refused and leaves no line in the list.
+            Try
+                Directory.CreateDirectory(Calc.AppPath & "参数文件\" & strNewProjectName)
+            Catch ex As Exception
+                MsgBox("新建项目文件夹出错！请重新输入项目名称！", , "注意")
+                Exit Sub
+            End Try
             Dim newfs As FileStream
             Dim newsw As StreamWriter
             ' FileMode.Create makes the file empty, so the append below leaves the new name as its
@@ -36,7 +44,6 @@ Public Class frmNew
             Finally
                 newsw.Close()
             End Try
-            Directory.CreateDirectory(Calc.AppPath & "参数文件\" & strNewProjectName)
             Dim newpqfs As New FileStream(Calc.AppPath & "参数文件\" & strNewProjectName & "\平曲线参数.txt", FileMode.Create)
             newpqfs.Close()
             Dim newsqfs As New FileStream(Calc.AppPath & "参数文件\" & strNewProjectName & "\竖曲线参数.txt", FileMode.Create)
@@ -76,9 +83,15 @@ Public Class frmNew
         Else
             ' Duplicates are judged by whether the folder exists, not by the project list.
             If (Directory.Exists(Calc.AppPath & "参数文件\" & strNewProjectName) = False) Then
+                ' The project folder is made before the name is listed, so a name that can't be a folder
+                ' name is refused and leaves no line in the list.
+                Try
+                    Directory.CreateDirectory(Calc.AppPath & "参数文件\" & strNewProjectName)
+                Catch ex As Exception
+                    MsgBox("新建项目文件夹出错！请重新输入项目名称！", , "注意")
+                    Exit Sub
+                End Try
                 Dim newsw As StreamWriter
-                ' The name is appended before the folder is made, so an exception after this point
-                ' leaves the name in the list.
                 newsw = New StreamWriter(Calc.AppPath & "参数文件\项目名称.txt", True, System.Text.Encoding.Default) With {.NewLine = vbCrLf}
                 Try
                     newsw.WriteLine(strNewProjectName)
@@ -87,7 +100,6 @@ Public Class frmNew
                 Finally
                     newsw.Close()
                 End Try
-                Directory.CreateDirectory(Calc.AppPath & "参数文件\" & strNewProjectName)
                 Dim newpqfs As New FileStream(Calc.AppPath & "参数文件\" & strNewProjectName & "\平曲线参数.txt", FileMode.Create)
                 newpqfs.Close()
                 Dim newsqfs As New FileStream(Calc.AppPath & "参数文件\" & strNewProjectName & "\竖曲线参数.txt", FileMode.Create)

@@ -16,7 +16,13 @@ Public Class ProjectTests
     <Fact>
     Public Sub NewProjectRefusesAnEmptyOrExistingName()
         Fresh()
+        Dim tooLong As New String("路"c, 90) ' 270 bytes, too long for a folder name here
+        NewProject(tooLong) ' the first project, which also makes 参数文件
+        Assert.Equal({"注意:新建项目文件夹出错！请重新输入项目名称！"}, Messages)
         NewProject("A")
+        Shown(Of frmNew)().txtNewProjectName.Text = tooLong
+        Answer(Sub() Shown(Of frmNew)().butNewProjectOK.PerformClick())
+        Assert.Equal({"注意:新建项目文件夹出错！请重新输入项目名称！"}, Messages)
         NewProject("A")
         Assert.Equal({"注意:项目已经存在！请重新输入项目名称！"}, Messages)
         Shown(Of frmNew)().txtNewProjectName.Text = "  "
@@ -91,5 +97,15 @@ Public Class ProjectTests
         Assert.Equal({2, 3}, {tftj, wftj})
         Assert.Equal(8.0, xzgd)
         Assert.Equal({"2", "3", "8"}, {EditData(Of frmBpcs)("A", Function(d) d.rbutBpcs).txtTfbpJs.Text, Shown(Of frmBpcs).txtWfbjJs.Text, Shown(Of frmBpcs).txtXzgd.Text})
+        Shown(Of frmBpcs).Dispose()
+        File.Delete(ProjectFile("A", "其他参数.txt"))
+        Main.MenuItem13.PerformClick() ' 编辑项目
+        Shown(Of frmEdit)().lstProject.SelectedItem = "A"
+        Shown(Of frmEdit)().butOk.PerformClick()
+        Shown(Of frmDataSelect)().rbutBpcs.Checked = True
+        Answer(Sub() Shown(Of frmDataSelect)().butDataNext.PerformClick())
+        Assert.Equal({"错误:读取其他参数错误！"}, Messages)
+        Application.DoEvents()
+        Assert.Empty(Application.OpenForms.OfType(Of frmBpcs))
     End Sub
 End Class
