@@ -256,7 +256,8 @@ Public Class frmMain
             End If
         End If
         '偏距
-        If Not (txtFyPj.Text.Trim = "") Then
+        ' A centre stake keeps the 0 that its calculation used, whatever the hidden box holds.
+        If Not (txtFyPj.Text.Trim = "") And yjdz <> "中" Then
             pj = txtFyPj.Text.Trim
         Else
             pj = 0

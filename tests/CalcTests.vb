@@ -27,7 +27,7 @@ Public Class CalcTests
         OpenExample()
         Main.comCz.SelectedIndex = 0 ' D1 (1100,1200)
         Main.txtFyhd.Text = "0.5"
-        Assert.Equal("1240.000,1180.000,36度52分12秒", Stake("300"))
+        Assert.Equal("1240.000,1180.000,36度52分12秒", Stake("300", "中桩", "5")) ' the hidden offset box still holds 5
         Assert.Equal({"351度52分12秒", "141.421", "102.316"}, {Main.txtFyfwj.Text, Main.txtFyjl.Text, Main.txtFygc.Text})
         Answer(Sub() Main.butFySave.PerformClick())
         Assert.Equal({"提示:保存成功。"}, Messages)
