@@ -1,7 +1,7 @@
 Option Strict Off
 Option Explicit On 
 ''' <summary>
-''' Adds a width-change record when lstIndex &lt; 0, otherwise rewrites record lstIndex.
+''' Adds a width-change record when lstIndex &lt; 0, otherwise inserts one before record lstIndex.
 ''' </summary>
 Public Class frmCgkdAdd
 
@@ -121,7 +121,7 @@ Public Class frmCgkdAdd
                         End If
 
                     Else
-                        '修改
+                        '插入
                         insertTxt(AppPath & "参数文件\" & openFileName & "\超高宽度参数.txt", lstIndex, lw & "," & rw & "," & fgd & "," & qzlj & "," & qylj & "," & qzlj1 & "," & qylj1 & "," & zzlj & "," & zylj & "," & zzlj1 & "," & zylj1 & "," & ljpd)
                         ' After an edit the list form is reopened and this form is disposed.
                         Dim frm As New frmCgkd

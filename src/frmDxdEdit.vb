@@ -4,6 +4,8 @@ Public Class frmDxdEdit
     ''' Closes without writing, so the parameter file stays unchanged.
     ''' </summary>
     Private Sub butDxdEditCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butDxdEditCancel.Click
+        Dim openfrm As frmDxd = New frmDxd
+        openfrm.Show()
         Me.Dispose()
     End Sub
 

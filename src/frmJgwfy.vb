@@ -81,16 +81,16 @@ Public Class frmJgwfy
                                                         ' A chainage strictly between dlq(i) and dlz(i) lies
                                                         ' inside a break, has no position on the line and
                                                         ' stops the calculation.
-                                                        If dDlds > dlq(i) And dDlds < dlz(i) Then
+                                                        If dJl > dlq(i) And dJl < dlz(i) Then
                                                             MsgBox("桩号不存在，请检查断链数据！", 0, "注意")
                                                             Exit Sub
                                                         Else
-                                                            ' And binds tighter than Or, so this reads (past
+                                                            ' And binds tighter than Or, so this reads (at or past
                                                             ' dlz(i) with positive dlc(i)) or (past dlq(i) with
                                                             ' negative dlc(i)). For dlq=100, dlz=120, dlc=20,
                                                             ' chainage 150 gives a running distance of
                                                             ' 150-20=130.
-                                                            If dDlds > dlz(i) And dlc(i) > 0 Or dDlds > dlq(i) And dlc(i) < 0 Then
+                                                            If dJl >= dlz(i) And dlc(i) > 0 Or dJl > dlq(i) And dlc(i) < 0 Then
                                                                 dJl = dJl - dlc(i)
                                                             End If
                                                         End If

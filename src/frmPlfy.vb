@@ -40,7 +40,7 @@ Public Class frmPlfy
                     For Me.i = 0 To Calc.ddd
                         ' A chainage strictly inside a chain-break range (between dlq and dlz) has
                         ' no position on the alignment, so it is rejected.
-                        If qdlc2 > Calc.dlq(i) And qdlc < Calc.dlz(i) Then
+                        If qdlc2 > Calc.dlq(i) And qdlc2 < Calc.dlz(i) Then
                             MsgBox("桩号不存在，请检查断链数据！", MsgBoxStyle.OkOnly, "注意") : Exit Sub
                         ElseIf (qdlc2 >= Calc.dlz(i) And Calc.dlc(i) > 0) Or _
                                (qdlc2 > Calc.dlq(i) And Calc.dlc(i) < 0) Then
@@ -87,7 +87,7 @@ Public Class frmPlfy
                 If Calc.bDL = True Then
                     For Me.i = 0 To Calc.ddd
                         ' Same break handling as for the start chainage.
-                        If zdlc2 > Calc.dlq(i) And zdlc < Calc.dlz(i) Then
+                        If zdlc2 > Calc.dlq(i) And zdlc2 < Calc.dlz(i) Then
                             MsgBox("桩号不存在，请检查断链数据！", MsgBoxStyle.OkOnly, "注意") : Exit Sub
                         ElseIf (zdlc2 >= Calc.dlz(i) And Calc.dlc(i) > 0) Or _
                                (zdlc2 > Calc.dlq(i) And Calc.dlc(i) < 0) Then
@@ -248,10 +248,10 @@ Public Class frmPlfy
         '断链处理
         If Calc.bDL = True Then
             For Me.i = 0 To Calc.ddd
-                If Calc.plfylc > Calc.dlq(i) And Calc.plfylc < Calc.dlz(i) Then
+                If jslc > Calc.dlq(i) And jslc < Calc.dlz(i) Then
                     MsgBox("桩号不存在，请检查断链数据！", MsgBoxStyle.OkOnly, "注意") : Exit Sub
-                ElseIf (Calc.plfylc >= Calc.dlz(i) And Calc.dlc(i) > 0) Or _
-                       (Calc.plfylc > Calc.dlq(i) And Calc.dlc(i) < 0) Then
+                ElseIf (jslc >= Calc.dlz(i) And Calc.dlc(i) > 0) Or _
+                       (jslc > Calc.dlq(i) And Calc.dlc(i) < 0) Then
                     jslc = jslc - Calc.dlc(i)
                 End If
             Next

@@ -85,13 +85,13 @@ Public Class frmSqx
         lstIndex = lstSqx.SelectedIndex() '记录被选的行 主要用在删除行上 和 插入行 '选择中的行
 
         If index <> "" Then
-            ' Row 0 is the start point and the last row is the end point; every other row is a
-            ' grade-change point.
+            ' Row 0 is the start point and the last row, when it has two fields as in Load, is the
+            ' end point; every other row is a grade-change point.
             If lstSqx.SelectedIndex = 0 Then
                 Dim newForm As New frmSqxQdEdit
                 newForm.Show()
                 Me.Dispose()
-            ElseIf lstSqx.SelectedIndex = lstSqx.Items.Count - 1 Then
+            ElseIf lstSqx.SelectedIndex = lstSqx.Items.Count - 1 And Split(index, ",").Length <= 2 Then
                 Dim newForm As New frmSqxZdEdit
                 newForm.Show()
                 Me.Dispose()

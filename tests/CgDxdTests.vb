@@ -18,6 +18,10 @@ Public Class CgDxdTests
         Next
         list.lstDxd.SelectedIndex = 1
         list.MenuItem2.PerformClick() ' 修改
+        Shown(Of frmDxdEdit)().butDxdEditCancel.PerformClick()
+        list = Shown(Of frmDxd)()
+        list.lstDxd.SelectedIndex = 1
+        list.MenuItem2.PerformClick() ' 修改
         Dim edit = Shown(Of frmDxdEdit)()
         Assert.Equal("1350", edit.txtDxdEditX.Text)
         edit.txtDxdEditX.Text = "1300"

@@ -16,6 +16,11 @@ Public Class SqxDlTests
         Assert.False(list.MenuItem6.Enabled)
         Answer(Sub() list.MenuItem5.PerformClick()) ' 返回 without an end
         Assert.Equal({"注意:还没有输入终点参数！"}, Messages)
+        list.lstSqx.SelectedIndex = 1
+        list.MenuItem2.PerformClick() ' 修改 the last row, a grade point while there is no end
+        Assert.Equal("4000", Shown(Of frmSqxEdit).txtSqxBjEdit.Text)
+        Shown(Of frmSqxEdit).butSqxEditOk.PerformClick()
+        list = Shown(Of frmSqx)()
         list.MenuItem7.PerformClick() ' 添加→终点
         Dim finish = Shown(Of frmSqxZdAdd)()
         finish.txtZdlc.Text = "1000" : finish.txtZdgc.Text = "99"
@@ -128,5 +133,26 @@ Public Class SqxDlTests
         Answer(Sub() list.MenuItem3.PerformClick(), DialogResult.Yes) ' 删除
         list.MenuItem5.PerformClick() ' 返回
         Assert.StartsWith("1080.000,1060.000,", Stake("100"))
+    End Sub
+
+    <Fact>
+    Public Sub BatchStakeoutAndStructureCornersPlaceAChainageAfterTwoBreaksAsStakeoutDoes()
+        Fresh()
+        ExampleProject("A")
+        WriteLines("A", "断链参数.txt", "100,90", "200,230")
+        OpenProject("A")
+        Assert.StartsWith("1168.000,1126.000,", Stake("230")) ' 230 is 210 on the line
+        Main.MenuItem9.PerformClick() ' 工具→批量放样
+        Dim batch = Shown(Of frmPlfy)()
+        batch.txtPlqd.Text = "230" : batch.txtPlzd.Text = "235" : batch.txtPlBc.Text = "5"
+        Answer(Sub() batch.butFyNext.PerformClick())
+        Assert.Empty(Messages)
+        Assert.Contains("X：1168.000 Y：1126.000", batch.txtFyjg.Text)
+        Main.MenuItem10.PerformClick() ' 工具→结构物角点放样
+        Dim corners = Shown(Of frmJgwfy)()
+        corners.txtJfyLc.Text = "230" : corners.txtJfyKq.Text = "10" : corners.txtJfyKh.Text = "10" : corners.txtJfyZz.Text = "5" : corners.txtJfyZy.Text = "5"
+        Answer(Sub() corners.butJfyCalc.PerformClick())
+        Assert.Empty(Messages)
+        Assert.EndsWith("X坐标：1179.000  Y坐标：1128.000", corners.txtJfyJg.Text.Split({vbCrLf}, StringSplitOptions.None)(0))
     End Sub
 End Class
