@@ -118,7 +118,7 @@ Public Class frmSqx
             Exit Sub
         End If
 
-        If lstSqx.SelectedIndex = lstSqx.Items.Count - 1 Then
+        If lstSqx.SelectedIndex = lstSqx.Items.Count - 1 And Split(lstSqx.Text, ",").Length <= 2 Then
             MsgBox("终点不能删除，只能修改！", , "注意")
             Exit Sub
         End If

@@ -21,6 +21,9 @@ Public Class SqxDlTests
         Assert.Equal("4000", Shown(Of frmSqxEdit).txtSqxBjEdit.Text)
         Shown(Of frmSqxEdit).butSqxEditOk.PerformClick()
         list = Shown(Of frmSqx)()
+        list.lstSqx.SelectedIndex = 1
+        Answer(Sub() list.MenuItem3.PerformClick(), DialogResult.No) ' 删除 it, then No
+        Assert.Equal({"提示:确认删除当前变坡点吗？"}, Messages)
         list.MenuItem7.PerformClick() ' 添加→终点
         Dim finish = Shown(Of frmSqxZdAdd)()
         finish.txtZdlc.Text = "1000" : finish.txtZdgc.Text = "99"
