@@ -123,7 +123,7 @@ Public Class frmCgkdAdd
                     Else
                         '插入
                         insertTxt(AppPath & "参数文件\" & openFileName & "\超高宽度参数.txt", lstIndex, lw & "," & rw & "," & fgd & "," & qzlj & "," & qylj & "," & qzlj1 & "," & qylj1 & "," & zzlj & "," & zylj & "," & zzlj1 & "," & zylj1 & "," & ljpd)
-                        ' After an edit the list form is reopened and this form is disposed.
+                        ' After an insert the list form is reopened and this form is disposed.
                         Dim frm As New frmCgkd
                         frm.Show()
                         Me.Dispose()

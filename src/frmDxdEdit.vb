@@ -1,7 +1,7 @@
 Public Class frmDxdEdit
 
     ''' <summary>
-    ''' Closes without writing, so the parameter file stays unchanged.
+    ''' Closes without writing and reopens the list, so the parameter file stays unchanged.
     ''' </summary>
     Private Sub butDxdEditCancel_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles butDxdEditCancel.Click
         Dim openfrm As frmDxd = New frmDxd
